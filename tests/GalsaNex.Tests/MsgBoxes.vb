@@ -39,14 +39,3 @@ Public NotInheritable Class MsgBoxes
         Ticker.Dispose()
     End Sub
 End Class
-
-''' <summary>
-''' The program's default form instances, as its own code reaches them by form name.
-''' </summary>
-Friend Module ProgramForms
-    Friend ReadOnly Property Forms As Global.GalsaNex.My.MyProject.MyForms
-        Get
-            Return Global.GalsaNex.My.MyProject.Forms
-        End Get
-    End Property
-End Module

@@ -1,6 +1,8 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Class StartTests
+    Inherits ProgramTest
+
     <Fact>
     Public Sub MainWindowSaysDemonstrationUseHasEnded()
         Using boxes As New MsgBoxes()
