@@ -44,12 +44,15 @@ Public Class DRADEREX_NmrEntr
         ' trip keeps only the date part.
         DRADEREX_NmrMain.NmrDOB1 = BrthDatePicker1.Value.ToShortDateString
 
+        ' The reading date is set before SeparateCount, which counts the days lived up to it and
+        ' opens the choice window that starts at it.
+        DRADEREX_NmrMain.IntrpDate = IntrpDatePicker1.Value.ToShortDateString
+
         ' SeparateCount reads NmrDOB1, so it must come after the line above.
         SeparateCount()
 
-        DRADEREX_NmrMain.IntrpDate = IntrpDatePicker1.Value.ToShortDateString
-
         DRADEREX_NmrMain.WriteNmrData = DRADEREX_NmrMain.FULLNME & ",  DOB1: =  " & DRADEREX_NmrMain.NmrDOB1.ToShortDateString
+        WriteAstroNmrFile()
         ' DoFileOrScreen runs only when FullMnthIntrpYN is 0.
         Select Case DRADEREX_NmrMain.FullMnthIntrpYN
 

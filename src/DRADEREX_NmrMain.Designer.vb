@@ -82,7 +82,6 @@ Partial Class DRADEREX_NmrMain
         Me.DRADEREX_NmrFileNmesBtn.TabIndex = 24
         Me.DRADEREX_NmrFileNmesBtn.Text = "File names"
         Me.DRADEREX_NmrFileNmesBtn.UseVisualStyleBackColor = False
-        Me.DRADEREX_NmrFileNmesBtn.Visible = False
         '
         'DRADEREX_NmrStartCancel
         '

@@ -83,6 +83,8 @@ Public Class DRADEREX_NmrMain
         If LogInYN = 1 Then
             ReadAstroNmrFile()
             ZEROBASEVARS()
+            ' The names window's Load closes the screen WhichIntrp names, which may be that window.
+            WhichIntrp = Me.Name
             DRADEREX_NmrFileData.Show()
         End If
     End Sub
@@ -252,15 +254,22 @@ Public Class DRADEREX_NmrMain
         ReadNmrFile.Close()
     End Sub
 
+    ''' <summary>
+    ''' Creates what is missing: the folders, the empty names file, and the folder that
+    ''' IntrpFileDrvFldrFileName names for the written interpretations.
+    ''' </summary>
     Private Sub DRADEREXNmrFileCreate()
-        If Directory.Exists("C:\Health") Then
-            If File.Exists("C:\Health\GalsaNex") Then
-                If File.Exists("C:\Health\GalsaNex\VelraLinNmrDataFile.Txt") = True Then
-                End If
-            End If
-            If Directory.Exists("C:\Health\DRADEREX_NumrologyFiles") Then
-            Else
-            End If
+        If Directory.Exists("C:\Health") = False Then
+            Directory.CreateDirectory("C:\Health")
+        End If
+        If Directory.Exists("C:\Health\GalsaNex") = False Then
+            Directory.CreateDirectory("C:\Health\GalsaNex")
+        End If
+        If File.Exists("C:\Health\GalsaNex\VelraLinNmrDataFile.Txt") = False Then
+            File.Create("C:\Health\GalsaNex\VelraLinNmrDataFile.Txt").Close()
+        End If
+        If Directory.Exists("C:\Health\DRADEREX_NmrologyFiles") = False Then
+            Directory.CreateDirectory("C:\Health\DRADEREX_NmrologyFiles")
         End If
     End Sub
 

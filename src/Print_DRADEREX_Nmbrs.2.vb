@@ -76,7 +76,9 @@ Partial Public Class Print_DRADEREX_Nmbrs
                ' RESHRNK leaves NMBRIN below 10.
                Case Else : NMBRIN = BRTHPTH1 : RESHRNK() : NmrFileLookUpNme &= "BRTHPATH\BRTHPA0" + NMBRIN.ToString() + ".DAT" : ReInitFileLookUp()
             End Select : End Select
-      ' Every birth path click also loads the day-of-birth text, after the birth path files.
+      ' Every birth path click also loads the day-of-birth text, after the birth path files. The
+      ' birth day is the one SeparateDate sets in DRADEREX_NmrMain.
+      Dim DAY1 As Integer = DRADEREX_NmrMain.DAY1
       Select Case DAY1
          ' The base is set again before this name is added, since names are built with &=. NMBRIN
          ' is set to the day before DAYofBRTHSUM runs.

@@ -612,6 +612,8 @@ Partial Public Class Print_DRADEREX_Nmbrs
         N3 = 0
         COUNTY = 0
         COUNTW = 0
+        ' The digit counts of the name start again too, or a second reading of it doubles the planes.
+        ONES = 0 : TWOS = 0 : THREES = 0 : FOURS = 0 : FIVES = 0 : SIXES = 0 : SEVNS = 0 : EIGHTS = 0 : NINES = 0
         FRSTNMESUM = 0
         SCNDNMESUM = 0
         THRDNMESUM = 0
@@ -676,6 +678,11 @@ Partial Public Class Print_DRADEREX_Nmbrs
 
         ReDim E1(Len(ReadNme))
         ReDim A1(Len(ReadNme))
+        ' The form's own letter arrays and first-name count were set for the name read before, so
+        ' they start again for this one.
+        ReDim Me.E1(Len(ReadNme))
+        ReDim ELtr1(Len(ReadNme) + 1)
+        FRSTLTR = 1
         BLANKS = 0
 
         ' ***** READLTRS - INITIALIZES VARIABLES AND SETS INITIAL VALUES FOR PROCESSING ********

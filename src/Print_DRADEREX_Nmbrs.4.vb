@@ -320,6 +320,7 @@ Partial Public Class Print_DRADEREX_Nmbrs
         NMBRIN = DESTINY + DRADEREX_NmrMain.BRTHPTH1
         ' As in PRSNALTY, one CHPSIZR call comes before the keep-list check.
         CHPSIZR()
+        REALIZE = NMBRIN
         Do While NMBRIN > 9
             Select Case NMBRIN
                 Case 10, 11, 13, 14, 16, 17, 19, 22, 33
@@ -337,6 +338,7 @@ Partial Public Class Print_DRADEREX_Nmbrs
 
         ' This is L1 minus the blank count, reduced the same way as destiny.
         NMBRIN = L1 - BLANKS
+        HABCHALL = NMBRIN
         Do While NMBRIN > 9
             Select Case NMBRIN
                 Case 10, 11, 13, 14, 16, 17, 19, 22, 33

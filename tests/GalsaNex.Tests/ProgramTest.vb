@@ -26,9 +26,24 @@ Public MustInherit Class ProgramTest
         Return CType(form.Controls.Find(name, True).Single(), T)
     End Function
 
-    ''' <summary>Clicks a button of a shown form, as a user would.</summary>
+    ''' <summary>
+    ''' Clicks a button as a user would. The click is raised directly, so it also reaches the
+    ''' buttons of the main window, which its trial check has closed.
+    ''' </summary>
     Protected Shared Sub Press(form As Form, name As String)
-        Find(Of Button)(form, name).PerformClick()
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Find(Of Button)(form, name), {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>
+    ''' Starts the program behind its trial check: the main window, logged in, shows the trial
+    ''' message and closes, and the rest of its Load sets today's dates and creates the files.
+    ''' </summary>
+    Protected Shared Sub StartBehindTrial()
+        DRADEREX_NmrMain.LogInYN = 1
+        Using boxes As New MsgBoxes()
+            Forms.DRADEREX_NmrMain.Show()
+            Assert.Contains("has ended", boxes.Joined())
+        End Using
     End Sub
 
     Protected Shared Function IsOpen(form As Form) As Boolean
@@ -49,7 +64,8 @@ Public MustInherit Class ProgramTest
         Return boxes
     End Function
 
-    Public Sub Dispose() Implements IDisposable.Dispose
+    ''' <summary>Closes and disposes every form of the program, as a new start would find them.</summary>
+    Protected Shared Sub CloseAll()
         For Each field In GetType(Global.GalsaNex.My.MyProject.MyForms).GetFields(BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance)
             Dim form = TryCast(field.GetValue(Forms), Form)
             If form IsNot Nothing Then
@@ -57,6 +73,10 @@ Public MustInherit Class ProgramTest
                 field.SetValue(Forms, Nothing)
             End If
         Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        CloseAll()
         Environment.CurrentDirectory = StartFolder
         Directory.Delete(Folder, True)
     End Sub
