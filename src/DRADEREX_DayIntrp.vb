@@ -668,7 +668,7 @@ Public Class DRADEREX_DayIntrp
 
         MNTHNAME()
 
-        DRADEREX_NmrMain.IntrpYear = CInt(DRADEREX_NmrWINMod1.YEARA)
+        DRADEREX_NmrMain.IntrpYear = DRADEREX_NmrMain.YEARA
 
         Me.DayIntrpMnthLbl.Text = DRADEREX_NmrMain.MONTHNM.ToString
 

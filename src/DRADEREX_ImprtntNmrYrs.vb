@@ -43,8 +43,11 @@ Public Class DRADEREX_ImprtntNmrYrs
         NmrFileLookUpNmbr = ImprtntYrsNmbrB.Text
         GetImprtntYrsNmbrFile()
     End Sub
-    Public Sub ImprtntYrsNmbrC_Click(ByVal Sender As Object, ByVal e As System.EventArgs) Handles ImprtntYrsNmbrC.Click
-        NmrFileLookUpNmbr = ImprtntYrsNmbrC.Text
+    ''' <summary>
+    ''' The C number is shown on ImprtntYrsNmrC, which lies over ImprtntYrsNmbrC, so both come here.
+    ''' </summary>
+    Public Sub ImprtntYrsNmbrC_Click(ByVal Sender As Object, ByVal e As System.EventArgs) Handles ImprtntYrsNmbrC.Click, ImprtntYrsNmrC.Click
+        NmrFileLookUpNmbr = ImprtntYrsNmrC.Text
         GetImprtntYrsNmbrFile()
     End Sub
     Public Sub ImprtntYrsNmbrD_Click(ByVal Sender As Object, ByVal e As System.EventArgs) Handles ImprtntYrsNmbrD.Click

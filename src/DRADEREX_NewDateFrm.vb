@@ -24,14 +24,17 @@ Public Class DRADEREX_NewDateFrm
     End Sub
 
     ''' <summary>
-    ''' "NmeIntrp" is the name-letter screen, which ReturnWhichIntrp has no case for.
+    ''' "NmeIntrp" is the name-letter screen, which ReturnWhichIntrp has no case for. The day screen
+    ''' closed itself to open this form, and its Load closes the screen WhichIntrp names, so the name
+    ''' is cleared before it is shown again; its Load sets it back.
     ''' </summary>
     Private Sub ReturnIntrpScreen()
         Select Case DRADEREX_NmrMain.WhichIntrp
             Case "NmeIntrp"
                 DRADEREX_NmrApplyNme.Show()
-            Case Else
-                DRADEREX_NmrMain.ReturnWhichIntrp()
+            Case "DRADEREX_DayIntrp"
+                DRADEREX_NmrMain.WhichIntrp = ""
+                DRADEREX_DayIntrp.Show()
         End Select
     End Sub
 

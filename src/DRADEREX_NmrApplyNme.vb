@@ -228,17 +228,10 @@ Public Partial Class DRADEREX_NmrApplyNme
                 DRADEREX_NmrMain.IntrpNMENMBR = DRADEREX_NmrMain.MDY_AGE
             Case Is > DRADEREX_NmrMain.NmeCycleSum
                 ' Decimal division keeps the fraction. Example: MDY_AGE 80 and NmeCycleSum 30 give
-                ' a = 2.666..., CInt gives 3, which is above a, so b drops to 2 and the target
-                ' becomes 30 * 0.666..., or 20 after rounding.
+                ' a = 2.666..., Fix keeps the 2 whole cycles in b, and the target becomes
+                ' 30 * 0.666..., or 20 after rounding.
                 IntrpNMENMBRa = DRADEREX_NmrMain.MDY_AGE / DRADEREX_NmrMain.NmeCycleSum
-                IntrpNMENMBRb = CInt(IntrpNMENMBRa)
-                Select Case IntrpNMENMBRb
-                    ' CInt rounds to the nearest whole number, so it can land above a. This branch
-                    ' replaces it with a - 1, and assigning that to the Integer field rounds it
-                    ' again.
-                    Case Is > IntrpNMENMBRa
-                        IntrpNMENMBRb = IntrpNMENMBRa - 1
-                End Select
+                IntrpNMENMBRb = Fix(IntrpNMENMBRa)
                 DRADEREX_NmrMain.IntrpNMENMBR = DRADEREX_NmrMain.NmeCycleSum * (IntrpNMENMBRa - IntrpNMENMBRb)
         End Select
         ' Decimal division leaves a tail such as 20.000...001. READLTRS2 compares the target by

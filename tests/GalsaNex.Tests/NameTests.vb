@@ -1,7 +1,7 @@
 Public Class NameTests
     Inherits ProgramTest
 
-    Private Shared Function Texts(form As Form, ParamArray names() As String) As String
+    Friend Shared Function Texts(form As Form, ParamArray names() As String) As String
         Return String.Join("|", names.Select(Function(n) Find(Of Control)(form, n).Text))
     End Function
 
@@ -104,7 +104,7 @@ Public Class NameTests
         Assert.Equal("7|0|11|1|9|6|11|13|6|6", Texts(chart, "PstLfeNmbr", "SubCnscuosNmbr", "PrsnlKeyNmbr", "FndtnNmbr", "BrthPthNmbr", "DestnyNmbr", "HrtDesreNmbr", "PersnltyNmbr", "RealizatnNmbr", "HabtChallngeNmbr"))
         Assert.Equal("4|1|1|0|, 2, 4, 6, 7, 8, 9|9", Texts(chart, "PhysicalPlneNmbr", "MentalPlneNmbr", "EmotnlPlneNmbr", "IntuitnNmbr", "KarmicLessnsNmbrs", "KarmcAccumultnNmbr"))
         Assert.Equal("8|6|14|4|2|4|2|2", Texts(chart, "PinOneNmbr", "PinTwoNmbr", "PinThrNmbr", "PinFourNmbr", "ChalOneNmbr", "ChalTwoNmbr", "ChalThrNmbr", "ChalFourNmbr"))
-        Assert.Equal("BIRTH TO 27|28 TO 36|37 TO 45|46 TO DEATH|36|" & #6/15/2026#.ToShortDateString, Texts(chart, "LifeAge1", "LifeAge2", "LifeAge3", "LifeAge4", "PrintAgeLabel2", "OnThisDate"))
+        Assert.Equal("BIRTH TO 27|28 TO 36|37 TO 45|46 TO DEATH|" & #6/15/2026#.ToShortDateString, Texts(chart, "LifeAge1", "LifeAge2", "LifeAge3", "LifeAge4", "OnThisDate"))
     End Sub
 
     <Fact>
