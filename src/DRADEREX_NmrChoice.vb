@@ -209,6 +209,12 @@ Public Class DRADEREX_NmrChoice
                 DRADEREX_NmrMain.MDYHdrYN = 0
                 DRADEREX_NmrMain.FullMnthIntrpYN = 1
         End Select
+        ' Then the question is asked, whose answers may set the flag to 2 or 3 instead. At name
+        ' entry NAtlOrMDY is still empty, and there is nothing to ask.
+        Select Case DRADEREX_NmrMain.NAtlOrMDY
+            Case "Natl", "MDY"
+                InterpFullMonth()
+        End Select
     End Sub
     Public Sub InterpFullMonth()
         ' Yes selects mode 2, which shows each section and appends it. No, then Yes, selects mode

@@ -490,9 +490,19 @@ Partial Public Class Print_DRADEREX_Nmbrs
         MessageBox.Show(NmeCycleSumMssge, "About Your Personal Cycle", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
+    ''' <summary>
+    ''' Writes the natal file at once: the header, which replaces any file of that name, then each
+    ''' reading the program holds as text for the chart's numbers, appended in turn.
+    ''' </summary>
     Public Sub WriteAllNatlToFile()
-
-
+        WriteDRADEREXNmrData = MssgeFileHdr
+        DRADEREX_NmrChoice.WriteDRADEREX_NmrFileHdrA()
+        IntrpWindow.GetFondatnIntrp()
+        DRADEREX_NmrChoice.WriteDRADEREX_NmrFileHdrB()
+        IntrpWindow.GetKeyNmbrIntrp()
+        DRADEREX_NmrChoice.WriteDRADEREX_NmrFileHdrB()
+        IntrpWindow.GetPastLifeIntrp()
+        DRADEREX_NmrChoice.WriteDRADEREX_NmrFileHdrB()
     End Sub
 
 #End Region

@@ -2,7 +2,7 @@ Imports System.Reflection
 
 ''' <summary>
 ''' Answers the program's message boxes while a test runs. A timer finds Mono's message box among
-''' the open forms, keeps its text and presses a button: the next queued answer, else OK, else No.
+''' the open forms, keeps its text and presses a button: the next queued answer where the box has it, else OK, else No.
 ''' </summary>
 Public NotInheritable Class MsgBoxes
     Implements IDisposable
@@ -29,8 +29,10 @@ Public NotInheritable Class MsgBoxes
             Answered.Add(box)
             Texts.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)))
             Dim buttons = CType(box.GetType().GetField("buttons", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box), Button()).Where(Function(b) b IsNot Nothing).ToList()
-            Dim wanted = If(Answers.Count > 0, Answers.Dequeue(), If(buttons.Any(Function(b) b.Text.Replace("&", "") = "OK"), "OK", "No"))
-            buttons.First(Function(b) b.Text.Replace("&", "") = wanted).PerformClick()
+            Dim labels = buttons.Select(Function(b) b.Text.Replace("&", "")).ToList()
+            Dim wanted = If(labels.Contains("OK"), "OK", "No")
+            If Answers.Count > 0 AndAlso labels.Contains(Answers.Peek()) Then wanted = Answers.Dequeue()
+            buttons(labels.IndexOf(wanted)).PerformClick()
         Next
     End Sub
 

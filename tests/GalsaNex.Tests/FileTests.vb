@@ -1,0 +1,48 @@
+Imports System.Text.RegularExpressions
+
+Public Class FileTests
+    Inherits ProgramTest
+
+    <Fact>
+    Public Sub DayScreenWritesEveryDayFromTheReadingDateToTheMonthsEnd()
+        For Each reading In {(#4/20/2026#, "APRIL", 11), (#2/20/2024#, "FEB.", 10), (#2/20/2025#, "FEB.", 9)}
+            StartBehindTrial()
+            EnterPerson("ANN LEE", #3/14/1990#, reading.Item1).Dispose()
+            Using boxes As New MsgBoxes("No", "Yes")
+                Press(Forms.DRADEREX_NmrChoice, "DRADEREX_DailyNmrs")
+                Assert.Contains("Write interpretations for " & vbCr & "ANN LEE's", boxes.Joined())
+            End Using
+            Dim save = Forms.SaveNmrIntrp
+            Assert.True(IsOpen(save))
+            Dim fileName = "C:\Health\DRADEREX_NmrologyFiles\LEEEMDY" & reading.Item1.Month & "20" & reading.Item1.Year & ".txt"
+            Assert.Equal(fileName, save.NatlMDYWriteFileNme.Text)
+            Press(save, "IntrpFileDrveNameOK")
+            Dim written = File.ReadAllText(fileName)
+            Assert.StartsWith("YEAR, MONTH and DAY Numerology interpretation by date and by name for: ANN LEE DOB: 3/14/1990", written)
+            Assert.Contains("For the year of " & reading.Item1.Year, written)
+            Dim days = Regex.Matches(written, "For " & Regex.Escape(reading.Item2) & " (\d+), " & reading.Item1.Year).Cast(Of Match)().Select(Function(m) CInt(m.Groups(1).Value))
+            Assert.Equal(Enumerable.Range(20, reading.Item3), days)
+            CloseAll()
+            DRADEREX_NmrMain.FullMnthIntrpYN = 0
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub NatalChartInModeThreeWritesTheHeaderAndItsThreeReadings()
+        StartBehindTrial()
+        EnterPerson("ANN LEE", #3/14/1990#, #6/15/2026#).Dispose()
+        Using boxes As New MsgBoxes("No", "Yes")
+            Press(Forms.DRADEREX_NmrChoice, "DRADEREX_NatalNmrs")
+            Dim chart = Forms.Print_DRADEREX_Nmbrs
+            Press(chart, "PstLfeNmbr")
+            Assert.Contains("Write full natal interpretations to ANN  LEE's natal File?", boxes.Joined())
+            Assert.Equal("3", DRADEREX_NmrMain.FullNatlIntrpYN)
+            Press(chart, "PstLfeNmbr")
+        End Using
+        Dim written = File.ReadAllText(DRADEREX_NmrMain.SaveNmrToFileName)
+        Assert.StartsWith("Natal Number interpretations for:" & vbCr & "     ANN LEE DOB: 3/14/1990", written)
+        Dim readings = {"Your Foundation of Character!" & vbCr & "     Your CHARACTER was built", "--The Key to your Personality!" & vbCr & "     You will find", "Your Past Life Influence! --- " & vbCr & "     As a LEARNED INDIVIDUAL"}
+        Assert.Equal(readings.Select(Function(r) written.IndexOf(r)).OrderBy(Function(i) i), readings.Select(Function(r) written.IndexOf(r)))
+        Assert.DoesNotContain(-1, readings.Select(Function(r) written.IndexOf(r)))
+    End Sub
+End Class
