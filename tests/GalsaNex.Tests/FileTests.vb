@@ -23,12 +23,12 @@ Public Class FileTests
             Dim days = Regex.Matches(written, "For " & Regex.Escape(reading.Item2) & " (\d+), " & reading.Item1.Year).Cast(Of Match)().Select(Function(m) CInt(m.Groups(1).Value))
             Assert.Equal(Enumerable.Range(20, reading.Item3), days)
             CloseAll()
-            DRADEREX_NmrMain.FullMnthIntrpYN = 0
         Next
     End Sub
 
     <Fact>
     Public Sub NatalChartInModeThreeWritesTheHeaderAndItsThreeReadings()
+        DRADEREX_NmrMain.FullNatlIntrpYN = Nothing
         StartBehindTrial()
         EnterPerson("ANN LEE", #3/14/1990#, #6/15/2026#).Dispose()
         Using boxes As New MsgBoxes("No", "Yes")

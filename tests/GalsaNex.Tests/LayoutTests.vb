@@ -17,6 +17,19 @@ Public Class LayoutTests
     End Sub
 
     <Fact>
+    Public Sub LoginAboutShowsTheProgramAndClosesOnOK()
+        Dim login = Forms.DRADEREX_NmrLogIn
+        login.Show()
+        Press(login, "DRADEREX_NmrProAbout")
+        Dim about = Forms.DRADEREX_NmrProAboutBox
+        Assert.True(IsOpen(about))
+        Assert.Equal("GalsaNex|Version 4.0.0.1|Copyright: Northwind Studio(TM)", NameTests.Texts(about, "LabelProductName", "LabelVersion", "LabelCopyright"))
+        Assert.StartsWith("Numerology readings", about.TextBoxDescription.Text)
+        Press(about, "OKButton")
+        Assert.False(IsOpen(about))
+    End Sub
+
+    <Fact>
     Public Sub AcceptingTheLicenceBringsBackTheMainWindow()
         Dim licence = Forms.DRADEREX_NmrLicense_Window
         licence.Show()

@@ -10,4 +10,11 @@ Public Class StartTests
             Assert.Contains("has ended on 04/01/2025", boxes.Joined())
         End Using
     End Sub
+
+    <Fact>
+    Public Sub SplashShowsTheProgramsTitleVersionAndCopyright()
+        Dim splash = Forms.DRADEREX_NmrSplash
+        splash.Show()
+        Assert.Equal("GalsaNex|Version 4_0_0_1|Copyright: Northwind Studio(TM)", NameTests.Texts(splash, "DRADEREX_AppTitle", "Version", "DRADEREX_CopyrightBox"))
+    End Sub
 End Class
