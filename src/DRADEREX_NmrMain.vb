@@ -259,18 +259,12 @@ Public Class DRADEREX_NmrMain
     ''' IntrpFileDrvFldrFileName names for the written interpretations.
     ''' </summary>
     Private Sub DRADEREXNmrFileCreate()
-        If Directory.Exists("C:\Health") = False Then
-            Directory.CreateDirectory("C:\Health")
-        End If
-        If Directory.Exists("C:\Health\GalsaNex") = False Then
-            Directory.CreateDirectory("C:\Health\GalsaNex")
-        End If
+        ' CreateDirectory makes any missing parent folder and leaves an existing one as it is.
+        Directory.CreateDirectory("C:\Health\GalsaNex")
         If File.Exists("C:\Health\GalsaNex\VelraLinNmrDataFile.Txt") = False Then
             File.Create("C:\Health\GalsaNex\VelraLinNmrDataFile.Txt").Close()
         End If
-        If Directory.Exists("C:\Health\DRADEREX_NmrologyFiles") = False Then
-            Directory.CreateDirectory("C:\Health\DRADEREX_NmrologyFiles")
-        End If
+        Directory.CreateDirectory("C:\Health\DRADEREX_NmrologyFiles")
     End Sub
 
     ''' <summary>

@@ -21,7 +21,7 @@ Public Class DayTests
     <Fact>
     Public Sub CalendarCycleShowsTheDaysNumbersReadingsAndANewDate()
         Dim day = OpenScreen("DRADEREX_DailyNmrs", #2/20/2024#)
-        Assert.Equal("FEB.|20|2024|7|9|11", NameTests.Texts(day, "DayIntrpMnthLbl", "DayIntrpDayLbl", "DayIntrpYRLbl", "YearIntrpNmbr", "MnthIntrpNmbr", "DayIntrpNmbr"))
+        Assert.Equal("FEB.|20|2024|7|9|11", Texts(day, "DayIntrpMnthLbl", "DayIntrpDayLbl", "DayIntrpYRLbl", "YearIntrpNmbr", "MnthIntrpNmbr", "DayIntrpNmbr"))
         Using boxes As New MsgBoxes()
             For Each number In {"YearIntrpNmbr", "MnthIntrpNmbr", "DayIntrpNmbr"}
                 Press(day, number)
@@ -34,7 +34,7 @@ Public Class DayTests
         End Using
         day = Forms.DRADEREX_DayIntrp
         Assert.True(IsOpen(day))
-        Assert.Equal("NOV.|15|2026|9|2|8", NameTests.Texts(day, "DayIntrpMnthLbl", "DayIntrpDayLbl", "DayIntrpYRLbl", "YearIntrpNmbr", "MnthIntrpNmbr", "DayIntrpNmbr"))
+        Assert.Equal("NOV.|15|2026|9|2|8", Texts(day, "DayIntrpMnthLbl", "DayIntrpDayLbl", "DayIntrpYRLbl", "YearIntrpNmbr", "MnthIntrpNmbr", "DayIntrpNmbr"))
         Press(day, "DRADEREX_DayIntrp_Close")
         Assert.True(IsOpen(Forms.DRADEREX_NmrChoice))
     End Sub
@@ -45,7 +45,7 @@ Public Class DayTests
         ' whatever day the test runs.
         Dim letters = OpenScreen("DRADEREX_Name_Daily", #6/15/2026#, #1/1/1990#)
         Dim shown = {"LtrIntrpDate", "MnthLtrLabl", "DayLtrLabl", "YrLtrLabel", "DRADEREX_IntrpNmeTxt", "DRADEREX_NmrYrLtrBtn", "DRADEREX_NmrMnthLtrBtn", "DRADEREX_NmrDayLtrBtn"}
-        Assert.Equal(#6/15/2026#.ToShortDateString & "|JUNE|15|2026|ANN|L|N|E", NameTests.Texts(letters, shown))
+        Assert.Equal(#6/15/2026#.ToShortDateString & "|JUNE|15|2026|ANN|L|N|E", Texts(letters, shown))
         Using boxes As New MsgBoxes()
             For Each letter In {"DRADEREX_NmrYrLtrBtn", "DRADEREX_NmrMnthLtrBtn", "DRADEREX_NmrDayLtrBtn"}
                 Press(letters, letter)
@@ -55,12 +55,12 @@ Public Class DayTests
             Assert.Contains("Keywords for you during JUNE, 2026 --- are ---- Confidence.", boxes.Texts(1))
             Assert.Contains("Keywords for you on JUNE 15, 2026 --- are ---- Amusement.", boxes.Texts(2))
             NewDate(letters, "NewDateNmeBtn", "NewDateCancel", #2/29/2024#)
-            Assert.Equal(#6/15/2026#.ToShortDateString & "|JUNE|15|2026|ANN|L|N|E", NameTests.Texts(Forms.DRADEREX_NmrApplyNme, shown))
+            Assert.Equal(#6/15/2026#.ToShortDateString & "|JUNE|15|2026|ANN|L|N|E", Texts(Forms.DRADEREX_NmrApplyNme, shown))
             NewDate(Forms.DRADEREX_NmrApplyNme, "NewDateNmeBtn", "NewDateOK", #2/29/2024#)
         End Using
         letters = Forms.DRADEREX_NmrApplyNme
         Assert.True(IsOpen(letters))
-        Assert.Equal(#2/29/2024#.ToShortDateString & "|FEB.|29|2024|ANN|N|A|E", NameTests.Texts(letters, shown))
+        Assert.Equal(#2/29/2024#.ToShortDateString & "|FEB.|29|2024|ANN|N|A|E", Texts(letters, shown))
         Press(letters, "ApplyNme_Close")
         Assert.True(IsOpen(Forms.DRADEREX_NmrChoice))
     End Sub
@@ -68,11 +68,11 @@ Public Class DayTests
     <Fact>
     Public Sub ImportantYearsOpenTheirAgesAndTheirChaldeanPages()
         Dim bands = OpenScreen("ImprtntYears", #6/15/2026#)
-        Assert.Equal("Birth thru 9 years", NameTests.Texts(bands, "YrsNmrYouthBtnA"))
+        Assert.Equal("Birth thru 9 years", Texts(bands, "YrsNmrYouthBtnA"))
         Press(bands, "YrsNmrYouthBtnA")
         Dim years = Forms.DRADEREX_ImprtntNmrYrs
         Assert.True(IsOpen(years))
-        Assert.Equal("ANN LEE|1 and 10|4 and 7|5 and 6|2|9|9|3|14|14|3", NameTests.Texts(years, "NmeLabel", "ImprtntYrsBtnA", "ImprtntYrsBtnB", "ImprtntYrsBtnC", "ImprtntYrsBtnD", "ImprtntYrsBtnE",
+        Assert.Equal("ANN LEE|1 and 10|4 and 7|5 and 6|2|9|9|3|14|14|3", Texts(years, "NmeLabel", "ImprtntYrsBtnA", "ImprtntYrsBtnB", "ImprtntYrsBtnC", "ImprtntYrsBtnD", "ImprtntYrsBtnE",
             "ImprtntYrsNmbrA", "ImprtntYrsNmbrB", "ImprtntYrsNmrC", "ImprtntYrsNmbrD", "ImprtntYrsNmbrE"))
         For Each number In {("ImprtntYrsNmbrA", "09"), ("ImprtntYrsNmbrB", "03"), ("ImprtntYrsNmrC", "14"), ("ImprtntYrsNmbrD", "14"), ("ImprtntYrsNmbrE", "03")}
             Press(years, number.Item1)

@@ -23,7 +23,7 @@ Public Class LayoutTests
         Press(login, "DRADEREX_NmrProAbout")
         Dim about = Forms.DRADEREX_NmrProAboutBox
         Assert.True(IsOpen(about))
-        Assert.Equal("GalsaNex|Version 4.0.0.1|Copyright: Northwind Studio(TM)", NameTests.Texts(about, "LabelProductName", "LabelVersion", "LabelCopyright"))
+        Assert.Equal("GalsaNex|Version 4.0.0.1|Copyright: Northwind Studio(TM)", Texts(about, "LabelProductName", "LabelVersion", "LabelCopyright"))
         Assert.StartsWith("Numerology readings", about.TextBoxDescription.Text)
         Press(about, "OKButton")
         Assert.False(IsOpen(about))

@@ -1,10 +1,6 @@
 Public Class NameTests
     Inherits ProgramTest
 
-    Friend Shared Function Texts(form As Form, ParamArray names() As String) As String
-        Return String.Join("|", names.Select(Function(n) Find(Of Control)(form, n).Text))
-    End Function
-
     <Fact>
     Public Sub MainWindowOpensTheEntryTheNamesFileAndItsAbout()
         StartBehindTrial()

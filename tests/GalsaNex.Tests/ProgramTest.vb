@@ -26,6 +26,11 @@ Public MustInherit Class ProgramTest
         Return CType(form.Controls.Find(name, True).Single(), T)
     End Function
 
+    ''' <summary>The texts the named controls show, joined by "|".</summary>
+    Protected Shared Function Texts(form As Form, ParamArray names() As String) As String
+        Return String.Join("|", names.Select(Function(n) Find(Of Control)(form, n).Text))
+    End Function
+
     ''' <summary>
     ''' Clicks a button as a user would. The click is raised directly, so it also reaches the
     ''' buttons of the main window, which its trial check has closed.

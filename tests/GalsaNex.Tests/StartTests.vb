@@ -15,6 +15,6 @@ Public Class StartTests
     Public Sub SplashShowsTheProgramsTitleVersionAndCopyright()
         Dim splash = Forms.DRADEREX_NmrSplash
         splash.Show()
-        Assert.Equal("GalsaNex|Version 4_0_0_1|Copyright: Northwind Studio(TM)", NameTests.Texts(splash, "DRADEREX_AppTitle", "Version", "DRADEREX_CopyrightBox"))
+        Assert.Equal("GalsaNex|Version 4_0_0_1|Copyright: Northwind Studio(TM)", Texts(splash, "DRADEREX_AppTitle", "Version", "DRADEREX_CopyrightBox"))
     End Sub
 End Class
