@@ -280,7 +280,7 @@ Public Class DRADEREX_NmrChoice
         ' days. If WhichMDY already exceeds MONTHEND, no day is written. The Exit Do below repeats
         ' the same test.
         Do Until DRADEREX_NmrMain.WhichMDY >= DRADEREX_NmrMain.MONTHEND + 1
-            DRADEREX_DayIntrp.PRSDAY()
+            DRADEREX_DayIntrp.SetIntrpDateInfo()
             DRADEREX_DayIntrp.DRADEREX_GetDailyIntrp()
             GoWriteDRADEREX_NmrIntrpFile()
 

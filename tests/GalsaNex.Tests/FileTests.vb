@@ -22,6 +22,11 @@ Public Class FileTests
             Assert.Contains("For the year of " & reading.Item1.Year, written)
             Dim days = Regex.Matches(written, "For " & Regex.Escape(reading.Item2) & " (\d+), " & reading.Item1.Year).Cast(Of Match)().Select(Function(m) CInt(m.Groups(1).Value))
             Assert.Equal(Enumerable.Range(20, reading.Item3), days)
+            If reading.Item1 = #2/20/2024# Then
+                ' The readings the day screen shows for 2/20/2024 (11) and for 2/21/2024 (3).
+                Assert.Contains("For FEB. 20, 2024 ---- is a good time for quiet pursuits", written)
+                Assert.Contains("For FEB. 21, 2024 ---- should be a fun time", written)
+            End If
             CloseAll()
         Next
     End Sub
