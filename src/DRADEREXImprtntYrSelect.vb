@@ -24,11 +24,11 @@ Public Class DRADEREXImprtntYrSelect
         DRADEREX_ImprtntNmrYrs.BaseTrnsfr3 = DRADEREX_NmrMain.DRADEREX_YouthBase
         Print_DRADEREX_Nmbrs.NMBRIN = DRADEREX_NmrMain.YthLtr1
         DRADEREX_ImprtntNmrYrs.ResrnkSnglDigit()
+        DRADEREX_ImprtntNmrYrs.ImprtntYrsBtnD.Text = DRADEREX_NmrMain.ImprtntYr1 + DRADEREX_NmrMain.YthLtr1
+        DRADEREX_ImprtntNmrYrs.ImprtntYrsBtnE.Text = DRADEREX_NmrMain.ImprtntYr2 - DRADEREX_NmrMain.YthLtr1
         ' WhichLrgr reads NMBRIN, so nothing may touch NMBRIN between ResrnkSnglDigit and this
         ' call.
         WhichLrgr()
-        DRADEREX_ImprtntNmrYrs.ImprtntYrsBtnD.Text = DRADEREX_NmrMain.ImprtntYr1 + DRADEREX_NmrMain.YthLtr1
-        DRADEREX_ImprtntNmrYrs.ImprtntYrsBtnE.Text = DRADEREX_NmrMain.ImprtntYr2 - DRADEREX_NmrMain.YthLtr1
         DRADEREX_ImprtntNmrYrs.ImprtntYrsNmbrA.Text = DRADEREX_NmrMain.DRADEREX_SpiritBase.ToString
         DRADEREX_ImprtntNmrYrs.ImprtntYrsNmbrB.Text = DRADEREX_NmrMain.MONTH1.ToString
         DRADEREX_ImprtntNmrYrs.ImprtntYrsNmrC.Text = DRADEREX_NmrMain.DRADEREX_YouthBase.ToString
@@ -37,16 +37,16 @@ Public Class DRADEREXImprtntYrSelect
         DRADEREX_ImprtntNmrYrs.Show()
     End Sub
     Public Sub YrsNmrYouthBtnB_Click(ByVal Sender As Object, ByVal e As EventArgs) Handles YrsNmrYouthBtnB.Click
-        DRADEREX_NmrMain.ImprtntYr1 = DRADEREX_NmrMain.ImprtntYrsBaseAge + 9
-        DRADEREX_NmrMain.ImprtntYr2 = DRADEREX_NmrMain.ImprtntYrsBaseAge + 18
+        DRADEREX_NmrMain.ImprtntYr1 = DRADEREX_NmrMain.ImprtntYrsBaseAge + 8
+        DRADEREX_NmrMain.ImprtntYr2 = DRADEREX_NmrMain.ImprtntYrsBaseAge + 17
         DRADEREX_ImprtntNmrYrs.BaseTrnsfr1 = DRADEREX_NmrMain.DRADEREX_SpiritBase
         DRADEREX_ImprtntNmrYrs.BaseTrnsfr2 = DRADEREX_NmrMain.MONTH1
         DRADEREX_ImprtntNmrYrs.BaseTrnsfr3 = DRADEREX_NmrMain.DRADEREX_YouthBase
         Print_DRADEREX_Nmbrs.NMBRIN = DRADEREX_NmrMain.YthLtr2
         DRADEREX_ImprtntNmrYrs.ResrnkSnglDigit()
-        WhichLrgr()
         DRADEREX_ImprtntNmrYrs.ImprtntYrsBtnD.Text = DRADEREX_NmrMain.ImprtntYr1 + DRADEREX_NmrMain.YthLtr2
         DRADEREX_ImprtntNmrYrs.ImprtntYrsBtnE.Text = DRADEREX_NmrMain.ImprtntYr2 - DRADEREX_NmrMain.YthLtr2
+        WhichLrgr()
         DRADEREX_ImprtntNmrYrs.ImprtntYrsNmbrA.Text = DRADEREX_NmrMain.DRADEREX_SpiritBase.ToString
         DRADEREX_ImprtntNmrYrs.ImprtntYrsNmbrB.Text = DRADEREX_NmrMain.MONTH1.ToString
         DRADEREX_ImprtntNmrYrs.ImprtntYrsNmrC.Text = DRADEREX_NmrMain.DRADEREX_YouthBase.ToString
@@ -56,16 +56,16 @@ Public Class DRADEREXImprtntYrSelect
     End Sub
 
     Public Sub YrsNmrYouthBtnC_Click(ByVal Sender As Object, ByVal e As EventArgs) Handles YrsNmrYouthBtnC.Click
-        DRADEREX_NmrMain.ImprtntYr1 = DRADEREX_NmrMain.ImprtntYrsBaseAge + 18
-        DRADEREX_NmrMain.ImprtntYr2 = DRADEREX_NmrMain.ImprtntYrsBaseAge + 27
+        DRADEREX_NmrMain.ImprtntYr1 = DRADEREX_NmrMain.ImprtntYrsBaseAge + 17
+        DRADEREX_NmrMain.ImprtntYr2 = DRADEREX_NmrMain.ImprtntYrsBaseAge + 26
         DRADEREX_ImprtntNmrYrs.BaseTrnsfr1 = DRADEREX_NmrMain.DRADEREX_SpiritBase
         DRADEREX_ImprtntNmrYrs.BaseTrnsfr2 = DRADEREX_NmrMain.MONTH1
         DRADEREX_ImprtntNmrYrs.BaseTrnsfr3 = DRADEREX_NmrMain.DRADEREX_YouthBase
         Print_DRADEREX_Nmbrs.NMBRIN = DRADEREX_NmrMain.YthLtr3
         DRADEREX_ImprtntNmrYrs.ResrnkSnglDigit()
-        WhichLrgr()
         DRADEREX_ImprtntNmrYrs.ImprtntYrsBtnD.Text = DRADEREX_NmrMain.ImprtntYr1 + DRADEREX_NmrMain.YthLtr3
         DRADEREX_ImprtntNmrYrs.ImprtntYrsBtnE.Text = DRADEREX_NmrMain.ImprtntYr2 - DRADEREX_NmrMain.YthLtr3
+        WhichLrgr()
         DRADEREX_ImprtntNmrYrs.ImprtntYrsNmbrA.Text = DRADEREX_NmrMain.DRADEREX_SpiritBase.ToString
         DRADEREX_ImprtntNmrYrs.ImprtntYrsNmbrB.Text = DRADEREX_NmrMain.MONTH1.ToString
         DRADEREX_ImprtntNmrYrs.ImprtntYrsNmrC.Text = DRADEREX_NmrMain.DRADEREX_YouthBase.ToString
@@ -82,9 +82,9 @@ Public Class DRADEREXImprtntYrSelect
         DRADEREX_ImprtntNmrYrs.BaseTrnsfr3 = DRADEREX_NmrMain.DRADEREX_MidBase
         Print_DRADEREX_Nmbrs.NMBRIN = DRADEREX_NmrMain.MidLtr1
         DRADEREX_ImprtntNmrYrs.ResrnkSnglDigit()
-        WhichLrgr()
         DRADEREX_ImprtntNmrYrs.ImprtntYrsBtnD.Text = DRADEREX_NmrMain.ImprtntYr1 + DRADEREX_NmrMain.MidLtr1
         DRADEREX_ImprtntNmrYrs.ImprtntYrsBtnE.Text = DRADEREX_NmrMain.ImprtntYr2 - DRADEREX_NmrMain.MidLtr1
+        WhichLrgr()
         DRADEREX_ImprtntNmrYrs.ImprtntYrsNmbrA.Text = DRADEREX_NmrMain.DRADEREX_SpiritBase.ToString
         DRADEREX_ImprtntNmrYrs.ImprtntYrsNmbrB.Text = DRADEREX_NmrMain.DAY1Sub.ToString
         DRADEREX_ImprtntNmrYrs.ImprtntYrsNmrC.Text = DRADEREX_NmrMain.DRADEREX_MidBase.ToString
@@ -93,13 +93,16 @@ Public Class DRADEREXImprtntYrSelect
         DRADEREX_ImprtntNmrYrs.Show()
     End Sub
     Public Sub YrsNmrMidBtnB_Click(ByVal Sender As Object, ByVal e As EventArgs) Handles YrsNmrMidBtnB.Click
-        DRADEREX_NmrMain.ImprtntYr1 = DRADEREX_NmrMain.ImprtntYrsBaseAge + 36
-        DRADEREX_NmrMain.ImprtntYr2 = DRADEREX_NmrMain.ImprtntYrsBaseAge + 45
+        DRADEREX_NmrMain.ImprtntYr1 = DRADEREX_NmrMain.ImprtntYrsBaseAge + 35
+        DRADEREX_NmrMain.ImprtntYr2 = DRADEREX_NmrMain.ImprtntYrsBaseAge + 44
+        DRADEREX_ImprtntNmrYrs.BaseTrnsfr1 = DRADEREX_NmrMain.DRADEREX_SpiritBase
+        DRADEREX_ImprtntNmrYrs.BaseTrnsfr2 = DRADEREX_NmrMain.DAY1Sub
+        DRADEREX_ImprtntNmrYrs.BaseTrnsfr3 = DRADEREX_NmrMain.DRADEREX_MidBase
         Print_DRADEREX_Nmbrs.NMBRIN = DRADEREX_NmrMain.MidLtr2
         DRADEREX_ImprtntNmrYrs.ResrnkSnglDigit()
-        WhichLrgr()
         DRADEREX_ImprtntNmrYrs.ImprtntYrsBtnD.Text = DRADEREX_NmrMain.ImprtntYr1 + DRADEREX_NmrMain.MidLtr2
         DRADEREX_ImprtntNmrYrs.ImprtntYrsBtnE.Text = DRADEREX_NmrMain.ImprtntYr2 - DRADEREX_NmrMain.MidLtr2
+        WhichLrgr()
         DRADEREX_ImprtntNmrYrs.ImprtntYrsNmbrA.Text = DRADEREX_NmrMain.DRADEREX_SpiritBase.ToString
         DRADEREX_ImprtntNmrYrs.ImprtntYrsNmbrB.Text = DRADEREX_NmrMain.DAY1Sub.ToString
         DRADEREX_ImprtntNmrYrs.ImprtntYrsNmrC.Text = DRADEREX_NmrMain.DRADEREX_MidBase.ToString
@@ -111,11 +114,14 @@ Public Class DRADEREXImprtntYrSelect
     Public Sub YrsNmrMidBtnC_Click(ByVal Sender As Object, ByVal e As EventArgs) Handles YrsNmrMidBtnC.Click
         DRADEREX_NmrMain.ImprtntYr1 = DRADEREX_NmrMain.ImprtntYrsBaseAge + 44
         DRADEREX_NmrMain.ImprtntYr2 = DRADEREX_NmrMain.ImprtntYrsBaseAge + 53
+        DRADEREX_ImprtntNmrYrs.BaseTrnsfr1 = DRADEREX_NmrMain.DRADEREX_SpiritBase
+        DRADEREX_ImprtntNmrYrs.BaseTrnsfr2 = DRADEREX_NmrMain.DAY1Sub
+        DRADEREX_ImprtntNmrYrs.BaseTrnsfr3 = DRADEREX_NmrMain.DRADEREX_MidBase
         Print_DRADEREX_Nmbrs.NMBRIN = DRADEREX_NmrMain.MidLtr3
         DRADEREX_ImprtntNmrYrs.ResrnkSnglDigit()
-        WhichLrgr()
         DRADEREX_ImprtntNmrYrs.ImprtntYrsBtnD.Text = DRADEREX_NmrMain.ImprtntYr1 + DRADEREX_NmrMain.MidLtr3
         DRADEREX_ImprtntNmrYrs.ImprtntYrsBtnE.Text = DRADEREX_NmrMain.ImprtntYr2 - DRADEREX_NmrMain.MidLtr3
+        WhichLrgr()
         DRADEREX_ImprtntNmrYrs.ImprtntYrsNmbrA.Text = DRADEREX_NmrMain.DRADEREX_SpiritBase.ToString
         DRADEREX_ImprtntNmrYrs.ImprtntYrsNmbrB.Text = DRADEREX_NmrMain.DAY1Sub.ToString
         DRADEREX_ImprtntNmrYrs.ImprtntYrsNmrC.Text = DRADEREX_NmrMain.DRADEREX_MidBase.ToString
@@ -131,9 +137,9 @@ Public Class DRADEREXImprtntYrSelect
         DRADEREX_ImprtntNmrYrs.BaseTrnsfr3 = DRADEREX_NmrMain.DRADEREX_EldrBase
         Print_DRADEREX_Nmbrs.NMBRIN = DRADEREX_NmrMain.EldrLtr1
         DRADEREX_ImprtntNmrYrs.ResrnkSnglDigit()
-        WhichLrgr()
         DRADEREX_ImprtntNmrYrs.ImprtntYrsBtnD.Text = DRADEREX_NmrMain.ImprtntYr1 + DRADEREX_NmrMain.EldrLtr1
         DRADEREX_ImprtntNmrYrs.ImprtntYrsBtnE.Text = DRADEREX_NmrMain.ImprtntYr2 - DRADEREX_NmrMain.EldrLtr1
+        WhichLrgr()
         DRADEREX_ImprtntNmrYrs.ImprtntYrsNmbrA.Text = DRADEREX_NmrMain.DRADEREX_SpiritBase.ToString
         Print_DRADEREX_Nmbrs.NMBRIN = DRADEREX_NmrMain.YEAR1
         ShrnkToBaseNmbr()
@@ -148,19 +154,19 @@ Public Class DRADEREXImprtntYrSelect
         DRADEREX_ImprtntNmrYrs.Show()
     End Sub
     Public Sub YrsNmrEldrBtnB_Click(ByVal Sender As Object, ByVal e As EventArgs) Handles YrsNmrEldrBtnB.Click
-        DRADEREX_NmrMain.ImprtntYr1 = DRADEREX_NmrMain.ImprtntYrsBaseAge + 63
-        DRADEREX_NmrMain.ImprtntYr2 = DRADEREX_NmrMain.ImprtntYrsBaseAge + 72
+        DRADEREX_NmrMain.ImprtntYr1 = DRADEREX_NmrMain.ImprtntYrsBaseAge + 62
+        DRADEREX_NmrMain.ImprtntYr2 = DRADEREX_NmrMain.ImprtntYrsBaseAge + 71
         DRADEREX_ImprtntNmrYrs.BaseTrnsfr1 = DRADEREX_NmrMain.DRADEREX_SpiritBase
         DRADEREX_ImprtntNmrYrs.BaseTrnsfr2 = DRADEREX_NmrMain.YEAR1
         DRADEREX_ImprtntNmrYrs.BaseTrnsfr3 = DRADEREX_NmrMain.DRADEREX_EldrBase
         Print_DRADEREX_Nmbrs.NMBRIN = DRADEREX_NmrMain.EldrLtr2
         DRADEREX_ImprtntNmrYrs.ResrnkSnglDigit()
-        WhichLrgr()
         DRADEREX_ImprtntNmrYrs.ImprtntYrsBtnD.Text = DRADEREX_NmrMain.ImprtntYr1 + DRADEREX_NmrMain.EldrLtr2
         DRADEREX_ImprtntNmrYrs.ImprtntYrsBtnE.Text = DRADEREX_NmrMain.ImprtntYr2 - DRADEREX_NmrMain.EldrLtr2
+        WhichLrgr()
         DRADEREX_ImprtntNmrYrs.ImprtntYrsNmbrA.Text = DRADEREX_NmrMain.DRADEREX_SpiritBase.ToString
-        ' NMBRIN still holds the value left after ResrnkSnglDigit and WhichLrgr. YEAR1 is loaded
-        ' only further down, for NmbrE.
+        ' As in the other elder handlers, NmbrB shows the reduced birth year.
+        Print_DRADEREX_Nmbrs.NMBRIN = DRADEREX_NmrMain.YEAR1
         ShrnkToBaseNmbr()
         DRADEREX_ImprtntNmrYrs.ImprtntYrsNmbrB.Text = Print_DRADEREX_Nmbrs.NMBRIN.ToString
         DRADEREX_ImprtntNmrYrs.ImprtntYrsNmrC.Text = DRADEREX_NmrMain.DRADEREX_EldrBase.ToString
@@ -179,13 +185,13 @@ Public Class DRADEREXImprtntYrSelect
         DRADEREX_ImprtntNmrYrs.BaseTrnsfr3 = DRADEREX_NmrMain.DRADEREX_EldrBase
         Print_DRADEREX_Nmbrs.NMBRIN = DRADEREX_NmrMain.EldrLtr3
         DRADEREX_ImprtntNmrYrs.ResrnkSnglDigit()
+        DRADEREX_ImprtntNmrYrs.ImprtntYrsBtnD.Text = DRADEREX_NmrMain.ImprtntYr1 + DRADEREX_NmrMain.EldrLtr3
+        DRADEREX_ImprtntNmrYrs.ImprtntYrsBtnE.Text = DRADEREX_NmrMain.ImprtntYr2 - DRADEREX_NmrMain.EldrLtr3
         WhichLrgr()
         DRADEREX_ImprtntNmrYrs.ImprtntYrsNmbrA.Text = DRADEREX_NmrMain.DRADEREX_SpiritBase.ToString
         ' YEAR1 is loaded only after WhichLrgr, so the year ordering above used the letter value.
         Print_DRADEREX_Nmbrs.NMBRIN = DRADEREX_NmrMain.YEAR1
         ShrnkToBaseNmbr()
-        DRADEREX_ImprtntNmrYrs.ImprtntYrsBtnD.Text = DRADEREX_NmrMain.ImprtntYr1 + DRADEREX_NmrMain.EldrLtr3
-        DRADEREX_ImprtntNmrYrs.ImprtntYrsBtnE.Text = DRADEREX_NmrMain.ImprtntYr2 - DRADEREX_NmrMain.EldrLtr3
         DRADEREX_ImprtntNmrYrs.ImprtntYrsNmbrB.Text = Print_DRADEREX_Nmbrs.NMBRIN.ToString
         DRADEREX_ImprtntNmrYrs.ImprtntYrsNmrC.Text = DRADEREX_NmrMain.DRADEREX_EldrBase.ToString
         DRADEREX_ImprtntNmrYrs.ImprtntYrsNmbrD.Text = DRADEREX_NmrMain.DRADEREX_EldrBase.ToString
@@ -195,12 +201,12 @@ Public Class DRADEREXImprtntYrSelect
         DRADEREX_ImprtntNmrYrs.Show()
     End Sub
     Public Sub YrsNmrOvrEldrA_Click(ByVal Sender As Object, ByVal e As EventArgs) Handles YrsNmrOvrEldrA.Click
-        DRADEREX_NmrMain.ImprtntYr1 = DRADEREX_NmrMain.ImprtntYrsBaseAge + 81
-        DRADEREX_NmrMain.ImprtntYr2 = DRADEREX_NmrMain.ImprtntYrsBaseAge + 90
+        DRADEREX_NmrMain.ImprtntYr1 = DRADEREX_NmrMain.ImprtntYrsBaseAge + 80
+        DRADEREX_NmrMain.ImprtntYr2 = DRADEREX_NmrMain.ImprtntYrsBaseAge + 89
         DRADEREX_ImprtntNmrYrs.BaseTrnsfr1 = DRADEREX_NmrMain.DRADEREX_SpiritBase
         DRADEREX_ImprtntNmrYrs.BaseTrnsfr2 = DRADEREX_NmrMain.YEAR1
         DRADEREX_ImprtntNmrYrs.BaseTrnsfr3 = DRADEREX_NmrMain.DRADEREX_OvrEldrBase
-        Print_DRADEREX_Nmbrs.NMBRIN = DRADEREX_NmrMain.MidLtr2
+        Print_DRADEREX_Nmbrs.NMBRIN = DRADEREX_NmrMain.OvrEldrLtr1
         DRADEREX_ImprtntNmrYrs.ResrnkSnglDigit()
         DRADEREX_ImprtntNmrYrs.ImprtntYrsBtnD.Text = DRADEREX_NmrMain.ImprtntYr1 + DRADEREX_NmrMain.OvrEldrLtr1
         DRADEREX_ImprtntNmrYrs.ImprtntYrsBtnE.Text = DRADEREX_NmrMain.ImprtntYr2 - DRADEREX_NmrMain.OvrEldrLtr1
@@ -542,14 +548,14 @@ Public Class DRADEREXImprtntYrSelect
         Return Print_DRADEREX_Nmbrs.NMBRIN
     End Function
     ''' <summary>
-    ''' The start position is the base age modulo the name length, computed in floating point. Any
-    ''' result below the length becomes 1. For example, base age 82 and a five-letter name give
-    ''' about 5 × (16.4 − 16) = 2, which becomes 1.
+    ''' The start position is the base age modulo the name length, computed in floating point. A
+    ''' result of 0 becomes 1. For example, base age 82 and a five-letter name give about
+    ''' 5 × (16.4 − 16) = 2.
     ''' </summary>
     Function GetStrtLtrNmbr()
         DRADEREX_NmrMain.StrtLtrNmbr = Len(DRADEREX_NmrMain.IntrpName1) * (DRADEREX_NmrMain.ImprtntYrsBaseAge / Len(DRADEREX_NmrMain.IntrpName1) - Int(DRADEREX_NmrMain.ImprtntYrsBaseAge / Len(DRADEREX_NmrMain.IntrpName1)))
         Select Case DRADEREX_NmrMain.StrtLtrNmbr
-            Case Is < Len(DRADEREX_NmrMain.IntrpName1)
+            Case Is < 1
                 DRADEREX_NmrMain.StrtLtrNmbr = 1
             Case Is > Len(DRADEREX_NmrMain.IntrpName1)
                 DRADEREX_NmrMain.StrtLtrNmbr = DRADEREX_NmrMain.StrtLtrNmbr - DRADEREX_NmrMain.NmeLength

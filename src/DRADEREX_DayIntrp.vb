@@ -110,7 +110,7 @@ Public Class DRADEREX_DayIntrp
 
         DRADEREX_DayIntrp.DAYINTRP = ""
 
-        DRADEREX_DayIntrp.DAYINTRP = vbCr & DRADEREX_NmrMain.FRSTNME & "The month of " & DRADEREX_NmrMain.MONTHNM & ", " & CStr(DRADEREX_NmrMain.YEARA)
+        DRADEREX_DayIntrp.DAYINTRP = vbCr & DRADEREX_NmrMain.FRSTNME & vbCr & "The month of " & DRADEREX_NmrMain.MONTHNM & ", " & CStr(DRADEREX_NmrMain.YEARA)
 
         DRADEREX_DayIntrp.IntrpPriod = " for " & DRADEREX_NmrMain.MONTHNM & ", " & CStr(DRADEREX_NmrMain.YEARA)
 

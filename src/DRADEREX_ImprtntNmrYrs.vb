@@ -98,6 +98,12 @@ Public Class DRADEREX_ImprtntNmrYrs
         Me.Close()
     End Sub
     ''' <summary>
+    ''' The title bar's close box brings the selection window back too.
+    ''' </summary>
+    Private Sub DRADEREX_ImprtntNmrYrs_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
+        DRADEREXImprtntYrSelect.Show()
+    End Sub
+    ''' <summary>
     ''' BaseTrnsfr1 to BaseTrnsfr3 must be set before this form loads.
     ''' </summary>
     Private Sub DRADEREX_ImprtntNmrYrs_Load(ByVal sender As Object, e As System.EventArgs) Handles MyBase.Load

@@ -83,6 +83,7 @@ Public Partial Class DRADEREX_NmrApplyNme
         PROGINTRP = ""
         PROGINTRP = "Keywords for you on " & DRADEREX_NmrMain.MONTHNM & " " & DRADEREX_NmrMain.DAYA.ToString & ", " & DRADEREX_NmrMain.YEARA.ToString & " ---"
         Call ALPHINTRP()
+        IntrpWindow.IntrpBoxText.Text = PROGINTRP
         DRADEREX_DayIntrp.IntrpPriod = " the day of " & DRADEREX_NmrMain.MONTHNM & " " & DRADEREX_NmrMain.DAYA.ToString & ", " & DRADEREX_NmrMain.YEARA.ToString
         DRADEREX_NmrMain.WriteDRADEREXNmrData = DRADEREX_NmrMain.WriteDRADEREXNmrData & Chr(13) & DRADEREX_NmrMain.FRSTNME & Chr(13) & "     " & PROGINTRP
         DRADEREX_NmrChoice.GoWriteDRADEREX_NmrIntrpFile()

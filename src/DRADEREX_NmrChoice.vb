@@ -53,6 +53,8 @@ Public Class DRADEREX_NmrChoice
     End Sub
 
     Private Sub CalcPersnlCycleDates_Click(sender As Object, e As EventArgs) Handles CalcPersnlCycleDatesBtn.Click
+        ' The list starts again from the birth date on every click.
+        DRADEREX_NmrMain.CalcDOB1YrNmrDays()
         GetPrsnlCycleStopYr()
         GetYrNmbrDaysOut()
         ' The first stop date is appended as "; day N, YYYY", with N taken from the NmbrYrDaysIn
@@ -78,7 +80,7 @@ Public Class DRADEREX_NmrChoice
             Case Is > DRADEREX_NmrMain.NmrDOB1.Year + DRADEREX_NmrMain.NmeCycleSum
                 MessageBox.Show(" We are in DRADEREX_NmrChoice.CalcPersnlCycleDates_Click #8 ")
                 Do Until PrsnlCycleStopYr >= DRADEREX_NmrMain.IntrpDate.Year
-                    DRADEREX_NmrChoice.PrsnlCycleStopYr = DRADEREX_NmrChoice.PrsnlCycleStopYr + DRADEREX_NmrMain.YrDecml + (DRADEREX_NmrMain.NmeCycleSum / 12)
+                    DRADEREX_NmrChoice.PrsnlCycleStopYr = DRADEREX_NmrChoice.PrsnlCycleStopYr + (DRADEREX_NmrMain.NmeCycleSum / 12)
                     MessageBox.Show("DRADEREX_NmrChoice.CalcPersnlCycleDates_Click #9 --- PrsnlCycleStopYr  = " & PrsnlCycleStopYr.ToString & ", ")
                 Loop
         End Select
@@ -115,7 +117,7 @@ Public Class DRADEREX_NmrChoice
         End Select
         ' The offsets are the days before each month in a common year. The > 31 test skips January
         ' (0) and February (31), so the leap day is added only from March on; April in a leap year
-        ' gives 91. For January and February, NmbrYrDaysIn keeps whatever value it had.
+        ' gives 91.
         If DRADEREX_NmrMain.YrNmbrDays > 31 Then
             DRADEREX_NewDateFrm.IsLeapYear()
 
@@ -123,6 +125,8 @@ Public Class DRADEREX_NmrChoice
                 Case 1 : DRADEREX_NmrMain.NmbrYrDaysIn = DRADEREX_NmrMain.YrNmbrDays + 1
                 Case 0 : DRADEREX_NmrMain.NmbrYrDaysIn = DRADEREX_NmrMain.YrNmbrDays
             End Select
+        Else
+            DRADEREX_NmrMain.NmbrYrDaysIn = DRADEREX_NmrMain.YrNmbrDays
         End If
     End Sub
     Public Sub GetYrNmbrDaysOut()
@@ -175,7 +179,7 @@ Public Class DRADEREX_NmrChoice
         Select Case ToFileOrScreen
             Case 0 : ChooseNmrFile_Screen()
             Case 1 : MssgBoxWriteDRADEREXNmrData()
-            Case 2 : MssgBoxWriteDRADEREXNmrData() : GoWriteDRADEREX_NmrIntrpFile()
+            Case 2 : GoWriteDRADEREX_NmrIntrpFile()
             Case 3
                 Select Case DRADEREX_NmrMain.NAtlOrMDY
                     Case "Natl"
@@ -240,7 +244,7 @@ Public Class DRADEREX_NmrChoice
                         ' WhichMDY starts at the chosen day, so the month file runs from that day
                         ' to month end rather than from the 1st.
                         DRADEREX_NmrMain.WhichMDY = DRADEREX_NmrMain.IntrpDate.Day
-                        DRADEREX_NmrMain.MDYDate = "MDY" & DRADEREX_NmrMain.MONTHA.ToString & DRADEREX_NmrMain.DAYA.ToString & DRADEREX_NmrMain.YEARA.ToString & ".txt"
+                        DRADEREX_NmrMain.MDYDate = "MDY" & DRADEREX_NmrMain.MONTHA.ToString("00") & DRADEREX_NmrMain.DAYA.ToString("00") & DRADEREX_NmrMain.YEARA.ToString & ".txt"
 
                         SaveNmrIntrp.Show()
 
@@ -289,7 +293,7 @@ Public Class DRADEREX_NmrChoice
             GoWriteDRADEREX_NmrIntrpFile()
 
             DRADEREX_NmrMain.IntrpDate = DateAdd(DateInterval.Day, 1, DRADEREX_NmrMain.IntrpDate)
-            If DRADEREX_NmrMain.IntrpDate = DRADEREX_NmrMain.NmrDOB1 Then
+            If DRADEREX_NmrMain.IntrpDate.Month = DRADEREX_NmrMain.NmrDOB1.Month AndAlso DRADEREX_NmrMain.IntrpDate.Day = DRADEREX_NmrMain.NmrDOB1.Day Then
                 DRADEREX_NewDateFrm.IsLeapYear()
                 DRADEREX_NmrEntr.GETAGE()
                 DRADEREX_NmrMain.NowAge = DRADEREX_NmrMain.NowAge + 1
@@ -332,8 +336,10 @@ Public Class DRADEREX_NmrChoice
     Public Sub GoWriteDRADEREX_NmrIntrpFile()
 
         ' 1 shows the text only, 2 shows it and appends it to the file, 3 and 4 append without
-        ' showing.
-        Select Case DRADEREX_NmrMain.FullMnthIntrpYN
+        ' showing. The flag is the one of the mode being read, natal or month, day and year.
+        Dim WriteYN = DRADEREX_NmrMain.FullMnthIntrpYN
+        If DRADEREX_NmrMain.NAtlOrMDY = "Natl" Then WriteYN = DRADEREX_NmrMain.FullNatlIntrpYN
+        Select Case WriteYN
             Case 1 : MssgBoxWriteDRADEREXNmrData()
             Case 2 : MssgBoxWriteDRADEREXNmrData() : WriteDRADEREX_NmrFileHdrB()
             Case 3, 4 : WriteDRADEREX_NmrFileHdrB()
@@ -362,11 +368,11 @@ Public Class DRADEREX_NmrChoice
                 DRADEREX_NmrMain.MssgeFileHdr = DRADEREX_NmrMain.NatlFileHdr
             Case "MDY"
 
-                ' Month, day and year are joined without padding or separators, so 1/12/2024 and
-                ' 11/2/2024 both end in MDY1122024.txt and share one file.
+                ' Month and day take two digits each, so 1/12/2024 and 11/2/2024 end in
+                ' MDY01122024.txt and MDY11022024.txt.
                 ' IntrpFileDrvFldrFileName is prefixed as it stands, so it must already end with a
                 ' path separator to name a folder.
-                DRADEREX_NmrMain.MDYWriteFileNme = DRADEREX_NmrMain.IntrpFileDrvFldrFileName & DRADEREX_NmrMain.SURNAME & DRADEREX_NmrMain.FrstNmeLtr & "MDY" & DRADEREX_NmrMain.IntrpDate.Month.ToString & DRADEREX_NmrMain.IntrpDate.Day.ToString & DRADEREX_NmrMain.IntrpDate.Year.ToString & ".txt"
+                DRADEREX_NmrMain.MDYWriteFileNme = DRADEREX_NmrMain.IntrpFileDrvFldrFileName & DRADEREX_NmrMain.SURNAME & DRADEREX_NmrMain.FrstNmeLtr & "MDY" & DRADEREX_NmrMain.IntrpDate.Month.ToString("00") & DRADEREX_NmrMain.IntrpDate.Day.ToString("00") & DRADEREX_NmrMain.IntrpDate.Year.ToString & ".txt"
                 DRADEREX_NmrMain.SaveNmrToFileName = DRADEREX_NmrMain.MDYWriteFileNme
                 DRADEREX_NmrMain.MDYFileHdr = "YEAR, MONTH and DAY Numerology interpretation by date and by name for: " & DRADEREX_NmrMain.FULLNME & " DOB: " & DRADEREX_NmrMain.NmrDOB1.Month.ToString & "/" & DRADEREX_NmrMain.NmrDOB1.Day.ToString & "/" & DRADEREX_NmrMain.NmrDOB1.Year.ToString & vbCr
                 DRADEREX_NmrMain.MssgeFileHdr = ""
@@ -409,10 +415,10 @@ Public Class DRADEREX_NmrChoice
         DRADEREX_NmrMain.WriteDRADEREXNmrData = ""
     End Sub
     Public Sub PersnlCycleNmbrsInfrmtn()
-        DRADEREX_NmrMain.NmeCycleSumYrs = DRADEREX_NmrMain.NmeCycleSum / 12
+        DRADEREX_NmrMain.NmeCycleSumYrs = Fix(DRADEREX_NmrMain.NmeCycleSum / 12)
         DRADEREX_NmrMain.NmeCycleSumYMDsMnths = (DRADEREX_NmrMain.NmeCycleSum / 12) - DRADEREX_NmrMain.NmeCycleSumYrs
         DRADEREX_NmrMain.NmeCycleSumYMDs = Fix(DRADEREX_NmrMain.NmeCycleSumYMDsMnths * 12)
-        DRADEREX_NmrMain.NmeCycleSumMDs = CInt(30 * ((DRADEREX_NmrMain.NmeCycleSum / 12) - (DRADEREX_NmrMain.NmeCycleSumYrs) - (DRADEREX_NmrMain.NmeCycleSumYMDs)))
+        DRADEREX_NmrMain.NmeCycleSumMDs = CInt(30 * ((DRADEREX_NmrMain.NmeCycleSumYMDsMnths * 12) - (DRADEREX_NmrMain.NmeCycleSumYMDs)))
         DRADEREX_NmrMain.NmeCycleSumMssge = DRADEREX_NmrMain.FRSTNME & " " & DRADEREX_NmrMain.SURNAME & "'s Personal Cycle numbers cover:" & vbCr & DRADEREX_NmrMain.NmeCycleSum.ToString & " days on your daily cycle." & vbCr & DRADEREX_NmrMain.NmeCycleSumYrs.ToString & " Years and " & DRADEREX_NmrMain.NmeCycleSumYMDs & " Month/s on your month cycle" & vbCr & DRADEREX_NmrMain.NmeCycleSum.ToString & " years on your yearly cycle! "
 
         MessageBox.Show(DRADEREX_NmrMain.NmeCycleSumMssge, "     Your Personal Cycle numbers from Bright Path Readings", MessageBoxButtons.OK, MessageBoxIcon.Information)

@@ -215,10 +215,9 @@ Public Class DRADEREX_NmrEntr
     End Function
     Public Sub GETAGE()
         DRADEREX_NmrMain.AGE = 0
-        ' These replace the reading-date month and day that SeparateDate stored, so the birthday
-        ' check compares against NowDate.
-        DRADEREX_NmrMain.MONTHA = DRADEREX_NmrMain.NowDate.Month
-        DRADEREX_NmrMain.DAYA = DRADEREX_NmrMain.NowDate.Day
+        ' The birthday check takes the month and day of the reading date, as the year count does.
+        DRADEREX_NmrMain.MONTHA = DRADEREX_NmrMain.IntrpDate.Month
+        DRADEREX_NmrMain.DAYA = DRADEREX_NmrMain.IntrpDate.Day
         ' DateDiff by year counts only year boundaries crossed. Born 12/15/1990 and read in June
         ' 2020, it gives 30, and the month check below brings that down to 29.
         DRADEREX_NmrMain.AGE = DateDiff(DateInterval.Year, _

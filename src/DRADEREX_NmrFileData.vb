@@ -26,9 +26,10 @@ Public Class DRADEREX_NmrFileData
 
         DRADEREX_NmrMain.IntrpName1 = ""
 
-        ' Each entry needs a comma after the name; with none, InStr gives 0 and Left throws. Comma
-        ' at 8 keeps "Ann Lee".
+        ' Each entry has a comma after the name. Comma at 8 keeps "Ann Lee". With no entry picked,
+        ' or one with no comma, nothing is read and the list stays open.
         DRADEREX_NmrFileData.IntLocatn = InStr(DRADEREX_NmrNamesList.Text, ",")
+        If DRADEREX_NmrFileData.IntLocatn = 0 Then Exit Sub
 
         DRADEREX_NmrMain.IntrpName1 = Microsoft.VisualBasic.Left(DRADEREX_NmrNamesList.Text, DRADEREX_NmrFileData.IntLocatn - 1)
 

@@ -6,7 +6,7 @@ Public Class DRADEREX_NmrLogIn
 
         DRADEREX_NmrMain.UserLogNme = User_NmrLoginBox.Text
         DRADEREX_NmrMain.User_NmrPsswrd = User_NmrPasswrdBox.Text
-        MsgBox("Your Name and User ID are " + DRADEREX_NmrMain.UserLogNme + " and " + DRADEREX_NmrMain.User_NmrPsswrd)
+        MsgBox("Your Name is " + DRADEREX_NmrMain.UserLogNme)
         DRADEREX_NmrMain.LogInYN = 1
         DRADEREX_NmrLicense_Window.Show()
         Me.Close()

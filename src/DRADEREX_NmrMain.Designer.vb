@@ -136,7 +136,7 @@ Partial Class DRADEREX_NmrMain
         '
         'DRADEREX_NmrMain
         '
-        Me.AcceptButton = Me.DRADEREX_NmrStartCancel
+        Me.AcceptButton = Me.DRADEREX_NmrNewNmeBtn
         Me.AccessibleName = "DRADEREX_NmrMain"
         Me.AccessibleRole = System.Windows.Forms.AccessibleRole.Window
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)

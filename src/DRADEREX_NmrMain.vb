@@ -187,7 +187,7 @@ Public Class DRADEREX_NmrMain
     Public Sub HideWhichIntrp()
         Select Case WhichIntrp
             Case "DRADEREX_NmrApplyNme"
-                DRADEREX_NmrApplyNme.Show()
+                DRADEREX_NmrApplyNme.Close()
             Case "DRADEREX_DayIntrp"
                 DRADEREX_DayIntrp.Close()
             Case "DRADEREX_NmrApplyNme"
@@ -232,6 +232,7 @@ Public Class DRADEREX_NmrMain
         ' The relative path is resolved against the current working directory.
         Dim DRADEREXNmrDataFile As New StreamReader("DRADEREXNmrDataFile.Txt")
         If DRADEREXNmrDataFile.ReadLine Is Nothing Then
+            DRADEREXNmrDataFile.Close()
             Exit Sub
         Else
             Do While DRADEREXNmrDataFile.ReadLine IsNot Nothing
@@ -311,10 +312,6 @@ Public Class DRADEREX_NmrMain
         End If
     End Sub
 
-    ''' <summary>
-    ''' This button is also the form's AcceptButton, so pressing Enter on the main window closes it
-    ''' too.
-    ''' </summary>
     Private Sub DRADEREX_NmrStartCancel_Click(sender As Object, e As EventArgs) Handles DRADEREX_NmrStartCancel.Click
         Close()
     End Sub

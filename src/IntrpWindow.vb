@@ -245,7 +245,7 @@ Public Class IntrpWindow
             Case 5
                 FondatnIntrp = FondatnIntrp + "     Your FOUNDATION is built on a DESIRE for CHANGE and VARIETY with "
                 FondatnIntrp = FondatnIntrp + "STRONG MENTAL CURIOSITY, ADVENTUROUSNESS, FRIENDLINESS, ADAPTABILITY, UNDERSTANDING, PROGRESSIVENESS, "
-                FondatnIntrp = FondatnIntrp + "GOOD JUDGEMENT, PERSUASIVENESS, and GOOD JUDGEMENT, "
+                FondatnIntrp = FondatnIntrp + "GOOD JUDGEMENT, "
                 FondatnIntrp = FondatnIntrp + "PERSUASIVENESS, and REJUVINATION." + ControlChars.Cr
                 FondatnIntrp = FondatnIntrp + "     However, if you are not careful you can be IRRESPONSIBLE, "
                 FondatnIntrp = FondatnIntrp + "SELF-INDULGENT, THOUGHTLESS, INCONSISTENT, and a PROCRASTINATOR."
@@ -693,9 +693,6 @@ Public Class IntrpWindow
                   " work for others. "
                 PhysiclMsg += _
                   "Yet you are careful with your own money, always buying" &
-                  " the best never settling for less." & ControlChars.Cr
-                PhysiclMsg += _
-                  "   Yet you are careful with your own money, always buying" &
                   " the best never settling for less." & ControlChars.Cr
                 PhysiclMsg += _
                   "   You need to have competent, powerful friends to match" &

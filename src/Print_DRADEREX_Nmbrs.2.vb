@@ -178,7 +178,7 @@ Partial Public Class Print_DRADEREX_Nmbrs
                Case Else : NMBRIN = BRTHPTH1 : RESHRNK() : NmrFileLookUpNme &= "REALIZE\RLZ2_" + NMBRIN.ToString() + ".DAT" : ReInitFileLookUp()
             End Select
          Case 22 : Select Case BRTHPTH1
-               Case < 10 : NmrFileLookUpNme &= "REALIZE\RLZ" + DESTINY.ToString() + "_" + BRTHPTH1.ToString() + ".DAT" : ReInitFileLookUp()
+               Case < 10 : NmrFileLookUpNme &= "REALIZE\RLZ4_" + BRTHPTH1.ToString() + ".DAT" : ReInitFileLookUp()
                Case 11 : NmrFileLookUpNme &= "REALIZE\RLZ4_2.DAT" : ReInitFileLookUp()
                Case 22 : NmrFileLookUpNme &= "REALIZE\RLZ4_4.DAT" : ReInitFileLookUp()
                Case Else : NMBRIN = BRTHPTH1 : RESHRNK() : NmrFileLookUpNme &= "REALIZE\RLZ4_" + NMBRIN.ToString() + ".DAT" : ReInitFileLookUp()

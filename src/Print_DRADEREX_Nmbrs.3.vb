@@ -213,7 +213,6 @@ Partial Public Class Print_DRADEREX_Nmbrs
                 NmrFileLookUpNme = NmrFileLookUpNme & "PINNACLE\PINNCL0" & PINTWO.ToString & ".DAT "
                 ReInitFileLookUp()
             Case Is > 9
-                ReInitFileLookUp()
                 'Find and assign User PinTwoNmbr To NMBRIN
                 NMBRIN = PINTWO
                 'Reduce Over 33 Numbers
@@ -221,7 +220,7 @@ Partial Public Class Print_DRADEREX_Nmbrs
                 'Resume Processing For A 2-digit PinTwoNmbr NMBRIN Value
                 PINTWO = NMBRIN
                 Select Case PINTWO
-                    Case Is < 10
+                    Case 10
                         NmrFileLookUpNme = NmrFileLookUpNme & "PINNACLE\PINNCL01.DAT"
                         ReInitFileLookUp()
                         NmrFileLookUpNme = NmrFileLookUpNme & "PINNACLE\PINNCL10.DAT"
@@ -269,7 +268,7 @@ Partial Public Class Print_DRADEREX_Nmbrs
                 'Resume Processing For A 2-digit PinThrNmbr NMBRIN Value
                 PINTHRE = NMBRIN
                 Select Case PINTHRE
-                    Case Is < 10
+                    Case 10
                         NmrFileLookUpNme = NmrFileLookUpNme & "PINNACLE\PINNCL01.DAT"
                         ReInitFileLookUp()
                         NmrFileLookUpNme = NmrFileLookUpNme & "PINNACLE\PINNCL10.DAT"
@@ -483,7 +482,7 @@ Partial Public Class Print_DRADEREX_Nmbrs
         ' next line turns into 6 months.
         NmeCycleSumYMDsMnths = NmeCycleSum / 12 - NmeCycleSumYrs
         NmeCycleSumYMDs = Fix(NmeCycleSumYMDsMnths * 12)
-        NmeCycleSumMDs = CInt(30 * (NmeCycleSum / 12 - NmeCycleSumYrs - NmeCycleSumYMDs))
+        NmeCycleSumMDs = CInt(30 * (NmeCycleSumYMDsMnths * 12 - NmeCycleSumYMDs))
         ' NmeCycleSum is shown unchanged both as the day count and as the year count. Only the
         ' month line uses the split values.
         NmeCycleSumMssge = FRSTNME & " " & SURNAME & "'s Personal Cycle numbers cover:" & vbCr & NmeCycleSum.ToString & " days on your daily cycle." & vbCr & NmeCycleSumYrs.ToString & " Years and " & NmeCycleSumYMDs & " Month/s on your month cycle" & vbCr & NmeCycleSum.ToString & " years on your year cycle!"
@@ -728,7 +727,7 @@ Partial Public Class Print_DRADEREX_Nmbrs
                     Do While ELtr1(I1) = " "
                         BLANKS = BLANKS + 1
                         I1 = I1 + 1
-                        ELtr1(I1) = Strings.Left(ReadNme, I1)
+                        ELtr1(I1) = Mid(ReadNme, I1, 1)
                         SUBNAME = ""
                         SURNAME = ""
                     Loop

@@ -207,6 +207,10 @@ Partial Public Class Print_DRADEREX_Nmbrs
                 End If
             ElseIf P1A < TOTLP1 Then
                 CalcPstLifeNmbr()
+            Else
+                ' A two-letter first name has only the one pair, already summed in slot 1 above.
+                PSTLFE = PASTLFE(1)
+                Exit Sub
             End If
         Loop
 
@@ -302,6 +306,7 @@ Partial Public Class Print_DRADEREX_Nmbrs
         ' CHPSIZR runs once before the loop, so even a value already in the keep-list goes through
         ' it one time.
         CHPSIZR()
+        PRSNLTY1 = NMBRIN
         Do While NMBRIN > 9
             Select Case NMBRIN
                 Case 10, 11, 13, 14, 16, 17, 19, 22, 33
@@ -534,12 +539,13 @@ Partial Public Class Print_DRADEREX_Nmbrs
         End Select
 
         NMBRIN = DRADEREX_NmrMain.YEAR1
-        ' YRPTH2 and YEARCHP are set only inside the inner loop. A year of 9 or less, or one whose
-        ' first reduction is in the keep-list, leaves them at their earlier values.
+        ' YRPTH2 and YEARCHP take the first reduction, and the inner loop reduces them further.
         Select Case NMBRIN
             Case Is > 9
                 CHPSIZR()
                 YRPTH = NMBRIN
+                YRPTH2 = NMBRIN
+                YEARCHP = NMBRIN
                 Select Case NMBRIN
                     Case 10, 11, 13, 14, 16, 17, 19, 22, 33
                         YRPTH = NMBRIN

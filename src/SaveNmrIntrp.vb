@@ -42,10 +42,10 @@ Public Class SaveNmrIntrp
                 DRADEREX_NmrMain.FullMnthIntrpYN = 3 ' go to the write section for full MDY
                 DRADEREX_NmrMain.WhichMDY = DRADEREX_NmrMain.IntrpDate.Day
 
-                ' The parts are joined without padding or separators, so month 1, day 5 and year 7
-                ' give MDY157.txt.
+                ' Month and day take two digits each, so month 1, day 15 and year 2024 give
+                ' MDY01152024.txt.
                 DRADEREX_NmrMain.MDYDate =
-                    "MDY" & DRADEREX_NmrMain.MONTHA.ToString & DRADEREX_NmrMain.DAYA.ToString & DRADEREX_NmrMain.YEARA.ToString & ".txt"
+                    "MDY" & DRADEREX_NmrMain.MONTHA.ToString("00") & DRADEREX_NmrMain.DAYA.ToString("00") & DRADEREX_NmrMain.YEARA.ToString & ".txt"
         End Select
         DRADEREX_NmrChoice.DRADEREX_NmrToEndOfMnth() '  This will write MDY.txt
 

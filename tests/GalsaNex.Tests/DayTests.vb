@@ -41,8 +41,6 @@ Public Class DayTests
 
     <Fact>
     Public Sub PersonalCycleShowsTheLettersTheirKeywordsAndANewDate()
-        ' Born on January 1, so the age the program takes from today's month and day is the same
-        ' whatever day the test runs.
         Dim letters = OpenScreen("DRADEREX_Name_Daily", #6/15/2026#, #1/1/1990#)
         Dim shown = {"LtrIntrpDate", "MnthLtrLabl", "DayLtrLabl", "YrLtrLabel", "DRADEREX_IntrpNmeTxt", "DRADEREX_NmrYrLtrBtn", "DRADEREX_NmrMnthLtrBtn", "DRADEREX_NmrDayLtrBtn"}
         Assert.Equal(#6/15/2026#.ToShortDateString & "|JUNE|15|2026|ANN|L|N|E", Texts(letters, shown))
@@ -54,6 +52,7 @@ Public Class DayTests
             Assert.Contains("Keywords for you during your 36th year are ---- Action.", boxes.Texts(0))
             Assert.Contains("Keywords for you during JUNE, 2026 --- are ---- Confidence.", boxes.Texts(1))
             Assert.Contains("Keywords for you on JUNE 15, 2026 --- are ---- Amusement.", boxes.Texts(2))
+            Assert.StartsWith("Keywords for you on JUNE 15, 2026", Forms.IntrpWindow.IntrpBoxText.Text)
             NewDate(letters, "NewDateNmeBtn", "NewDateCancel", #2/29/2024#)
             Assert.Equal(#6/15/2026#.ToShortDateString & "|JUNE|15|2026|ANN|L|N|E", Texts(Forms.DRADEREX_NmrApplyNme, shown))
             NewDate(Forms.DRADEREX_NmrApplyNme, "NewDateNmeBtn", "NewDateOK", #2/29/2024#)
@@ -81,6 +80,18 @@ Public Class DayTests
         Next
         Press(years, "CloseYrsBtn")
         Assert.True(IsOpen(bands))
+        ' Each band works out the years its button names, smaller first, from its own numbers.
+        Press(bands, "YrsNmrYouthBtnB")
+        Assert.Equal("9 thru 18 years|9 and 18|13|14", Texts(bands, "YrsNmrYouthBtnB") & "|" & Texts(Forms.DRADEREX_ImprtntNmrYrs, "ImprtntYrsBtnA", "ImprtntYrsBtnD", "ImprtntYrsBtnE"))
+        ' The title bar's close box brings the bands back too.
+        Forms.DRADEREX_ImprtntNmrYrs.Close()
+        Assert.True(IsOpen(bands))
+        Press(bands, "YrsNmrMidBtnB")
+        Assert.Equal("36 and 45|40 and 41", Texts(Forms.DRADEREX_ImprtntNmrYrs, "ImprtntYrsBtnA", "ImprtntYrsBtnB"))
+        Press(Forms.DRADEREX_ImprtntNmrYrs, "CloseYrsBtn")
+        Press(bands, "YrsNmrEldrBtnB")
+        Assert.Equal("19|19", Texts(Forms.DRADEREX_ImprtntNmrYrs, "ImprtntYrsNmbrB", "ImprtntYrsNmbrE"))
+        Press(Forms.DRADEREX_ImprtntNmrYrs, "CloseYrsBtn")
         Press(bands, "DRADEREXImprtntYrSlctClose")
         Assert.True(IsOpen(Forms.DRADEREX_NmrChoice))
     End Sub
@@ -93,6 +104,16 @@ Public Class DayTests
             Press(Forms.DRADEREX_NmrChoice, "CalcPersnlCycleDatesBtn")
             Assert.StartsWith("     ANN LEE's lifetime mid-cycle dates are DOB 3/14/1990; day 73, 1992; day 73, 1994; day 73, 1996;", boxes.Joined())
             Assert.Matches("day 73, (" & (Today.Year + 20).ToString & "|" & (Today.Year + 21).ToString & ")\.$", boxes.Joined())
+            ' A second click gives the same list again.
+            Press(Forms.DRADEREX_NmrChoice, "CalcPersnlCycleDatesBtn")
+            Assert.Equal(boxes.Texts(0), boxes.Texts(1))
+        End Using
+        ' A February birth day counts January's 31 days before it.
+        Forms.DRADEREX_NmrChoice.Close()
+        EnterPerson("ANN LEE", #2/20/1990#, Today).Dispose()
+        Using boxes As New MsgBoxes()
+            Press(Forms.DRADEREX_NmrChoice, "CalcPersnlCycleDatesBtn")
+            Assert.StartsWith("     ANN LEE's lifetime mid-cycle dates are DOB 2/20/1990; day 51, 1992;", boxes.Joined())
         End Using
     End Sub
 End Class

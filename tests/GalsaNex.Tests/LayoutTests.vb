@@ -2,14 +2,14 @@ Public Class LayoutTests
     Inherits ProgramTest
 
     <Fact>
-    Public Sub LoggingInNamesBothAndOpensTheLicence()
+    Public Sub LoggingInNamesTheUserAndOpensTheLicence()
         Dim login = Forms.DRADEREX_NmrLogIn
         login.Show()
         login.User_NmrLoginBox.Text = "ANN"
         login.User_NmrPasswrdBox.Text = "A-17"
         Using boxes As New MsgBoxes()
             Press(login, "DRADEREX_NmrLogIn_OK")
-            Assert.Equal("Your Name and User ID are ANN and A-17", boxes.Joined())
+            Assert.Equal("Your Name is ANN", boxes.Joined())
         End Using
         Assert.Equal(1, DRADEREX_NmrMain.LogInYN)
         Assert.True(IsOpen(Forms.DRADEREX_NmrLicense_Window))

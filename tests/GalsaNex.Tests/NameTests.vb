@@ -47,7 +47,9 @@ Public Class NameTests
         StartBehindTrial()
         EnterPerson("ANN LEE", #3/14/1990#, #6/15/2026#).Dispose()
         Forms.DRADEREX_NmrChoice.Close()
-        EnterPerson("BARTHOLOMEW KRISTOFFERSON VANDERBILT", #11/29/1975#, #6/15/2026#).Dispose()
+        Using boxes = EnterPerson("BARTHOLOMEW KRISTOFFERSON VANDERBILT", #11/29/1975#, #6/15/2026#)
+            Assert.Contains("189 days on your daily cycle." & vbCr & "15 Years and 9 Month/s on your month cycle", boxes.Joined())
+        End Using
         Forms.DRADEREX_NmrChoice.Close()
         Dim lines = File.ReadAllLines("C:\Health\GalsaNex\VelraLinNmrDataFile.Txt")
         Assert.Equal({"ANN LEE,  DOB1: =  " & #3/14/1990#.ToShortDateString, "BARTHOLOMEW KRISTOFFERSON VANDERBILT,  DOB1: =  " & #11/29/1975#.ToShortDateString}, lines)
@@ -59,6 +61,9 @@ Public Class NameTests
         Dim names = Forms.DRADEREX_NmrFileData
         Assert.True(IsOpen(names))
         Assert.Equal(lines, names.DRADEREX_NmrNamesList.Items.Cast(Of String)())
+        ' OK with no name picked reads nothing and leaves the list open.
+        Press(names, "DRADEREX_NmrFileData_OK")
+        Assert.True(IsOpen(names))
         names.DRADEREX_NmrNamesList.SelectedIndex = 0
         Press(names, "DRADEREX_NmrFileData_OK")
         Assert.True(IsOpen(Forms.DRADEREX_NmrChoice))
@@ -85,9 +90,9 @@ Public Class NameTests
         Assert.False(IsOpen(Forms.DRADEREX_NmrChoice))
     End Sub
 
-    Private Shared Function OpenChart() As Print_DRADEREX_Nmbrs
+    Private Shared Function OpenChart(Optional name As String = "ANN LEE") As Print_DRADEREX_Nmbrs
         StartBehindTrial()
-        EnterPerson("ANN LEE", #3/14/1990#, #6/15/2026#).Dispose()
+        EnterPerson(name, #3/14/1990#, #6/15/2026#).Dispose()
         Using New MsgBoxes()
             Press(Forms.DRADEREX_NmrChoice, "DRADEREX_NatalNmrs")
         End Using
@@ -101,6 +106,17 @@ Public Class NameTests
         Assert.Equal("4|1|1|0|, 2, 4, 6, 7, 8, 9|9", Texts(chart, "PhysicalPlneNmbr", "MentalPlneNmbr", "EmotnlPlneNmbr", "IntuitnNmbr", "KarmicLessnsNmbrs", "KarmcAccumultnNmbr"))
         Assert.Equal("8|6|14|4|2|4|2|2", Texts(chart, "PinOneNmbr", "PinTwoNmbr", "PinThrNmbr", "PinFourNmbr", "ChalOneNmbr", "ChalTwoNmbr", "ChalThrNmbr", "ChalFourNmbr"))
         Assert.Equal("BIRTH TO 27|28 TO 36|37 TO 45|46 TO DEATH|" & #6/15/2026#.ToShortDateString, Texts(chart, "LifeAge1", "LifeAge2", "LifeAge3", "LifeAge4", "OnThisDate"))
+        ' A personality of 12 is reduced, and a two-letter first name is its one pair.
+        CloseAll()
+        Assert.Equal("3", Texts(OpenChart("ANN BEE"), "PersnltyNmbr"))
+        CloseAll()
+        Assert.Equal("4", Texts(OpenChart("AL LEE"), "PstLfeNmbr"))
+        ' A destiny of 22 stands as 4 in the name of its realization page.
+        CloseAll()
+        chart = OpenChart("ANN JEE")
+        Assert.Equal("22|9", Texts(chart, "DestnyNmbr", "BrthPthNmbr"))
+        Press(chart, "RealizatnNmbr")
+        Assert.Equal("https://www.numerology-data.example/ProgramData/Numrolgy/REALIZE\RLZ4_9.DAT", Find(Of TextBox)(Forms.DRADEREX_MainBrowser, "TxtURL").Text)
     End Sub
 
     <Fact>
