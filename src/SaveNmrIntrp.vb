@@ -11,7 +11,7 @@ Public Class SaveNmrIntrp
         Me.Close()
     End Sub
 
-#Region "ProcessFileSaveName (in SaveNmrIntrp 1 of 1)"
+#Region "ProcessFileSaveName"
     Public Sub ProcessFileSaveName()
         ' What type of writing to file?
 
@@ -31,7 +31,7 @@ Public Class SaveNmrIntrp
     End Sub
 #End Region
 
-#Region "WriteMonthToFile used in ProcessFileSaveName inSaveNmrIntrp 1 of 1"
+#Region "WriteMonthToFile used in ProcessFileSaveName"
     Public Sub WriteMonthToFile()
         ' For any other NAtlOrMDY value, neither flag is set, yet the write below still runs.
         Select Case DRADEREX_NmrMain.NAtlOrMDY
@@ -52,7 +52,7 @@ Public Class SaveNmrIntrp
     End Sub
 #End Region
 
-#Region "Save Not Run Must Cancel already in Intrp (in SaveNmrIntrp 1 of 1)"
+#Region "Save Not Run Must Cancel already in Intrp"
     Private Sub IntrpFileDrveNameCancel_Click( _
             ByVal sender As System.Object, ByVal e As System.EventArgs) _
             Handles IntrpFileDrveNameCancel.Click
@@ -66,7 +66,7 @@ Public Class SaveNmrIntrp
     End Sub
 #End Region
 
-#Region "Save Nmbr To File chk (in SaveNmrIntrp 1 of 1)"
+#Region "Save Nmbr To File chk"
     Private Sub SaveNmrIntrp_Load( _
             ByVal sender As System.Object, ByVal e As System.EventArgs) _
             Handles MyBase.Load

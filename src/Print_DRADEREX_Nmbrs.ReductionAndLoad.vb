@@ -2,7 +2,7 @@ Imports System.IO
 Partial Public Class Print_DRADEREX_Nmbrs
     Inherits System.Windows.Forms.Form
 
-#Region "ReductionToOneDigit (in Print_DRADEREX_Nmbrs 7 of 7)"
+#Region "ReductionToOneDigit"
     ''' <summary>
     ''' Reduces NMBRIN to one digit by repeated digit sums and returns it, leaving the same value in
     ''' NMBRIN and YR8. Example: 1987 gives 25, then 7. A value of 9 or less, including 0 and
@@ -147,7 +147,7 @@ Partial Public Class Print_DRADEREX_Nmbrs
 
 #End Region
 
-#Region "LetterToNmbrTransf (in Print_DRADEREX_Nmbrs 7 of 7)"
+#Region "LetterToNmbrTransf"
     ''' <summary>
     ''' Maps the letter in DRADEREX_NmrMain.ELtra to its value on the 1 to 9 cycle. K and V give 11
     ''' and 22 instead of the 2 and 4 the cycle would give. A character that matches no case leaves
@@ -218,7 +218,7 @@ Partial Public Class Print_DRADEREX_Nmbrs
 #End Region
 
 
-#Region "Print_DRADEREX_Nmbrs Load Calc/Print all nmbrs (in Print_DRADEREX_Nmbrs 7 of 7)"
+#Region "Print_DRADEREX_Nmbrs Load Calc/Print all nmbrs"
     ''' <summary>
     ''' Order matters here. The name and date fields are set first, then the calculations run, and
     ''' only then are the Shared results copied into the controls.
