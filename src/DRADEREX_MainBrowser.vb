@@ -25,7 +25,7 @@
 
     End Sub
 
-    Private Sub DRADEREX_BrowserQuit_QUIT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DRADEREX_BrowserQuit.Click
+    Private Sub DRADEREX_BrowserQuit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DRADEREX_BrowserQuit.Click
         Me.Close()
     End Sub
 End Class

@@ -79,7 +79,7 @@ Public Class DRADEREX_NmrEntr
 
 
     End Sub
-    Private Sub DRADEREX_NmrEntr_QUIT_Click(sender As Object, e As EventArgs) Handles DRADEREX_NmrEntr_Quit.Click
+    Private Sub DRADEREX_NmrEntr_Quit_Click(sender As Object, e As EventArgs) Handles DRADEREX_NmrEntr_Quit.Click
         MsgBox(DRADEREX_NmrMain.UserLogNme & " -- You can email comments to: " _
                 & vbCr & "or: comments@northwind-readings.example" & vbCr & "Thank you.")
         DialogResult = Windows.Forms.DialogResult.Cancel

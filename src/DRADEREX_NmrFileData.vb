@@ -57,7 +57,7 @@ Public Class DRADEREX_NmrFileData
 
     End Sub
 
-    Private Sub DRADEREX_NmrFileData_Cncl_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles DRADEREX_NmrFileData_Cncl.Click
+    Private Sub DRADEREX_NmrFileData_Cncl_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DRADEREX_NmrFileData_Cncl.Click
 
         Me.DialogResult = Windows.Forms.DialogResult.Cancel
 

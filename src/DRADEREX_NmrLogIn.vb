@@ -12,7 +12,7 @@ Public Class DRADEREX_NmrLogIn
         Me.Close()
     End Sub
 
-    Private Sub DRADEREX_NmrAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DRADEREX_NmrProAbout.Click
+    Private Sub DRADEREX_NmrProAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DRADEREX_NmrProAbout.Click
         DRADEREX_NmrProAboutBox.Show()
     End Sub
 

@@ -145,7 +145,7 @@ Public Class DRADEREX_NmrMain2
     Public Sub ZEROEATVARS()
     End Sub
 
-    Private Sub DRADEREX_NmrWIN_1_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub DRADEREX_NmrMain2_Load(sender As Object, e As EventArgs) Handles Me.Load
 
     End Sub
 

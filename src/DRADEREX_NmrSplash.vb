@@ -1,7 +1,7 @@
 Imports System.IO
 
 Partial Public NotInheritable Class DRADEREX_NmrSplash
-    Private Sub SplashScreen2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub DRADEREX_NmrSplash_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Set up the dialog text at runtime according to the application's assembly information.  
 
         'Application titleCertain values are not available at design time.  They must be set at run time, before they are attempted to be accessed.
