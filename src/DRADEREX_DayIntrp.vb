@@ -110,9 +110,9 @@ Public Class DRADEREX_DayIntrp
 
         DRADEREX_DayIntrp.DAYINTRP = ""
 
-        DRADEREX_DayIntrp.DAYINTRP = vbCr & DRADEREX_NmrMain.FRSTNME & vbCr & "The month of " & DRADEREX_NmrMain.MONTHNM & ", " & CStr(DRADEREX_NmrMain.YEARA)
+        DRADEREX_DayIntrp.DAYINTRP = vbCr & DRADEREX_NmrMain.FRSTNME & vbCr & "The month of " & DRADEREX_NmrMain.MONTHNM & ", " & DRADEREX_NmrMain.YEARA
 
-        DRADEREX_DayIntrp.IntrpPriod = " for " & DRADEREX_NmrMain.MONTHNM & ", " & CStr(DRADEREX_NmrMain.YEARA)
+        DRADEREX_DayIntrp.IntrpPriod = " for " & DRADEREX_NmrMain.MONTHNM & ", " & DRADEREX_NmrMain.YEARA
 
         DRADEREX_NmrMain.INTPDAY = DRADEREX_NmrMain.PERSMNTH
 
@@ -128,13 +128,13 @@ Public Class DRADEREX_DayIntrp
 
         DAYINTRP = ""
 
-        DAYINTRP = vbCr & DRADEREX_NmrMain.FRSTNME & vbCr & "For " & DRADEREX_NmrMain.MONTHNM & " " & CStr(DRADEREX_NmrMain.IntrpDate.Day) & ", " & CStr(DRADEREX_NmrMain.YEARA)
+        DAYINTRP = vbCr & DRADEREX_NmrMain.FRSTNME & vbCr & "For " & DRADEREX_NmrMain.MONTHNM & " " & DRADEREX_NmrMain.IntrpDate.Day & ", " & DRADEREX_NmrMain.YEARA
 
         DRADEREX_NmrMain.INTPDAY = DRADEREX_NmrMain.PERSDAY
 
         GETDAYINTRP()
 
-        DRADEREX_DayIntrp.IntrpPriod = vbCr & DRADEREX_NmrMain.FRSTNME & vbCr & " For " & DRADEREX_NmrMain.MONTHNM & " " & CStr(DRADEREX_NmrMain.IntrpDate.Day) & ", " & CStr(DRADEREX_NmrMain.YEARA)
+        DRADEREX_DayIntrp.IntrpPriod = vbCr & DRADEREX_NmrMain.FRSTNME & vbCr & " For " & DRADEREX_NmrMain.MONTHNM & " " & DRADEREX_NmrMain.IntrpDate.Day & ", " & DRADEREX_NmrMain.YEARA
 
         DRADEREX_NmrMain.WriteDRADEREXNmrData = DRADEREX_NmrMain.WriteDRADEREXNmrData & DAYINTRP
 
@@ -152,7 +152,7 @@ Public Class DRADEREX_DayIntrp
 
         DRADEREX_DayIntrp.DAYINTRP = ""
 
-        DRADEREX_DayIntrp.DAYINTRP = vbCr & vbCr & DRADEREX_NmrMain.FRSTNME & vbCr & "For the year of " & CStr(DRADEREX_NmrMain.YEARA)
+        DRADEREX_DayIntrp.DAYINTRP = vbCr & vbCr & DRADEREX_NmrMain.FRSTNME & vbCr & "For the year of " & DRADEREX_NmrMain.YEARA
 
         GETDAYINTRP()
 

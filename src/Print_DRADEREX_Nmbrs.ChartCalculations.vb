@@ -393,8 +393,6 @@ Partial Public Class Print_DRADEREX_Nmbrs
     End Sub
     Sub KARMNUMB()
 
-        Dim ReduceSub2
-        ReduceSub2 = 0
         ' KRMCACCM and KARMC are added to here, never reset.
         If ONES = 0 Then
             KRMCACCM = KRMCACCM + 1
@@ -438,7 +436,6 @@ Partial Public Class Print_DRADEREX_Nmbrs
         ' master number here.
         NMBRIN = KRMCACCM
         If NMBRIN > 9 Then
-            ReduceSub2 = 1
             Do While NMBRIN > 9
                 CHPSIZR()
                 Select Case NMBRIN
@@ -447,21 +444,18 @@ Partial Public Class Print_DRADEREX_Nmbrs
                 End Select
             Loop
             KRMCACCM = NMBRIN
-            ReduceSub2 = 0
         End If
 
         ' The subconscious self always uses a fully reduced value, so 11 becomes a single digit
         ' before being taken from 9.
         NMBRIN = KRMCACCM
-        Dim ZeroReduce As Integer
         Do While NMBRIN > 9
             CNVRTY = 1
             CHPSIZR()
         Loop
         SUBCSELF = 9 - NMBRIN
         NMBRIN = SUBCSELF
-        ZeroReduce = NMBRIN
-        If ZeroReduce < 0 Then
+        If NMBRIN < 0 Then
             ABS()
             SUBCSELF = 9 - NMBRIN
         End If
@@ -483,7 +477,6 @@ Partial Public Class Print_DRADEREX_Nmbrs
     End Sub
     Sub BDateIntrp()
 
-        Dim CncatStr As String
         NMBRIN = DRADEREX_NmrMain.MONTH1
         Select Case NMBRIN
             Case Is > 9
@@ -567,8 +560,7 @@ Partial Public Class Print_DRADEREX_Nmbrs
         End Select
 
         ' The message shows the unreduced sum of month, day and year.
-        CncatStr = "Is " & (DRADEREX_NmrMain.MONTH1 + DRADEREX_NmrMain.DAY1 + DRADEREX_NmrMain.YEAR1).ToString & " an important year for " & vbCr & DRADEREX_NmrMain.FRSTNME & " in some manner? "
-        MsgBox(CncatStr)
+        MsgBox("Is " & (DRADEREX_NmrMain.MONTH1 + DRADEREX_NmrMain.DAY1 + DRADEREX_NmrMain.YEAR1).ToString & " an important year for " & vbCr & DRADEREX_NmrMain.FRSTNME & " in some manner? ")
 
     End Sub
     Sub BRTHPATH()
@@ -715,9 +707,7 @@ Partial Public Class Print_DRADEREX_Nmbrs
     Sub SHRNKNMBR()
 
         Dim OrTotal2
-        Dim HldRdcAcm
         Dim YearReduce
-        HldRdcAcm = 0
         OrTotal2 = 0
         YearReduce = 0
 
@@ -741,7 +731,6 @@ Partial Public Class Print_DRADEREX_Nmbrs
             End Select
 
         Loop
-LinRescuekeer:
         NMBRIN = YR8
         YearReduce = 1
         OrTotal2 = 0

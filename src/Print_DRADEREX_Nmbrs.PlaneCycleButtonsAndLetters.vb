@@ -606,7 +606,6 @@ Partial Public Class Print_DRADEREX_Nmbrs
     ' ******************************************************************************************************************************************************************************************************************************
     Public Sub READLTRS()
 
-        Dim N4, N3, X2 As Object
         ' The E1 and A1 declared here are local and hide any wider arrays with those names. The
         ' ReDims below size only these locals, so the E1 that GETALPHANMB fills and
         ' ZeroReadltrsBase clears is a different array.
@@ -617,8 +616,6 @@ Partial Public Class Print_DRADEREX_Nmbrs
         '            FROM READLTRS SUBROUTING SECTION
         ' *********************************************
 
-        N4 = 0
-        N3 = 0
         COUNTY = 0
         COUNTW = 0
         ' The digit counts of the name start again too, or a second reading of it doubles the planes.
@@ -629,7 +626,6 @@ Partial Public Class Print_DRADEREX_Nmbrs
         FRTHNMESUM = 0
         FFTHNMESUM = 0
         NmeCycleSum = 0
-        X2 = 1
         NMENMBR = 0
         P1 = 0
         TOTLP1 = 0

@@ -39,7 +39,6 @@ Partial Public Class Print_DRADEREX_Nmbrs
         Dim SUML3 As Integer
         Dim SUML3A As Integer
         Dim SUML4 As Integer
-        Dim SUML4A As Integer
         Dim RemdrL1 As Integer
         Dim RemdrL2 As Integer
         Dim RemdrL3 As Integer
@@ -306,7 +305,7 @@ Partial Public Class Print_DRADEREX_Nmbrs
 
         ' WriteMonthToFile sets FullNatlIntrpYN to 3 on a Natl save, so later loads skip
         ' DoFileOrScreen while it keeps that value.
-        If DRADEREX_NmrMain.FullNatlIntrpYN = CStr(0) Then
+        If DRADEREX_NmrMain.FullNatlIntrpYN = "0" Then
             DRADEREX_NmrChoice.DoFileOrScreen()
             ' sub writes to file ... from here
         End If
