@@ -403,7 +403,6 @@ Public Class DRADEREXImprtntYrSelect
     ''' unchanged.
     ''' </summary>
     Function ChaldnSubs()
-        Dim YMEBaseSubB As Integer
         Select Case Print_DRADEREX_Nmbrs.NMBRIN
             ' The loop keeps reducing while the value is above 52 and returns early once it drops
             ' below 10. Any nested call back into this function comes with a value from 34 to 52,
@@ -411,8 +410,7 @@ Public Class DRADEREXImprtntYrSelect
             Case Is > 52
                 Do While Print_DRADEREX_Nmbrs.NMBRIN > 52
                     ShrnkToBaseNmbr()
-                    YMEBaseSubB = Print_DRADEREX_Nmbrs.NMBRIN
-                    If YMEBaseSubB < 10 Then Return Print_DRADEREX_Nmbrs.NMBRIN
+                    If Print_DRADEREX_Nmbrs.NMBRIN < 10 Then Return Print_DRADEREX_Nmbrs.NMBRIN
                 Loop
             Case Else
                 Select Case ChaldnSubNmbr

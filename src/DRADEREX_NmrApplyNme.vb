@@ -110,13 +110,10 @@ Public Partial Class DRADEREX_NmrApplyNme
     End Sub
     Public Function READLTRS2()
         DRADEREX_NmrMain.IntrpName1 = DRADEREX_NmrMain.FULLNME
-        ' These locals are Object, and this L2 hides the Integer field L2, so the loop never reads
-        ' or writes the field.
-        Dim L1, L2, L3, L4 As Object
-        L1 = 1
+        ' This local is Object, and it hides the Integer field L2, so the loop never reads or
+        ' writes the field.
+        Dim L2 As Object
         L2 = 0
-        L3 = 0
-        L4 = 0
         ' The sum and the shared E1a start at zero on each call, so one period's values never
         ' carry into the next.
         IntrpNmbrSum = 0

@@ -51,8 +51,7 @@ Public Class IntrpWindow
     ''' </summary>
     Public Sub GetIntrpWhat()
 
-        Dim Intrp As String = Print_DRADEREX_Nmbrs.IntrpWhat
-        Select Case Intrp
+        Select Case Print_DRADEREX_Nmbrs.IntrpWhat
             Case Is = "FONDATN"
 
                 ' For 11 and 22 the text is built twice, once before and once after KYNMBR is
@@ -90,8 +89,7 @@ Public Class IntrpWindow
                 ' converted to a number to compare with the Case values, so "011" matches 11. Text
                 ' that is not a number, including an empty box, raises an InvalidCastException
                 ' here.
-                Dim WhichEpoch As String = Print_DRADEREX_Nmbrs.PrsnlKeyNmbr.Text
-                Select Case WhichEpoch
+                Select Case Print_DRADEREX_Nmbrs.PrsnlKeyNmbr.Text
                     ' As in the FONDATN branch, 10, 11, 22 and 33 get a build before and a build
                     ' after the reduction. KeyNmbrIntrp selects on KYNMBR, so the KYNMBR1 values
                     ' set here do not change its wording, and the second result replaces the

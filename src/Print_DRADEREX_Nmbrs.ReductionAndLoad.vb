@@ -154,9 +154,7 @@ Partial Public Class Print_DRADEREX_Nmbrs
     ''' 0.
     ''' </summary>
     Public Function ALPHADATA()
-        Dim x As String
-        x = DRADEREX_NmrMain.ELtra
-        Select Case x
+        Select Case DRADEREX_NmrMain.ELtra
             Case "A"
                 E1a = 1
             Case "B"
