@@ -69,9 +69,9 @@ Public Class DRADEREX_NmrEntr
     Public Sub WriteAstroNmrFile()
         ' Opens in append mode, so each call adds one line. The file is created if it does not
         ' exist, but the folder must already exist or the constructor throws.
-        Dim AstroNmrFileFileWriter As New System.IO.StreamWriter("C:\Health\GalsaNex\VelraLinNmrDataFile.Txt", True)
+        Dim AstroNmrFileWriter As New System.IO.StreamWriter("C:\Health\GalsaNex\VelraLinNmrDataFile.Txt", True)
 
-        With AstroNmrFileFileWriter
+        With AstroNmrFileWriter
             .WriteLine(DRADEREX_NmrMain.WriteNmrData)
 
             .Close()

@@ -190,8 +190,6 @@ Public Class DRADEREX_NmrMain
                 DRADEREX_NmrApplyNme.Close()
             Case "DRADEREX_DayIntrp"
                 DRADEREX_DayIntrp.Close()
-            Case "DRADEREX_NmrApplyNme"
-                DRADEREX_NmrApplyNme.Close()
             Case "DRADEREX_NmrFileData"
                 DRADEREX_NmrFileData.Close()
             Case "Print_DRADEREX_Nmbrs"
@@ -210,8 +208,6 @@ Public Class DRADEREX_NmrMain
                 DRADEREX_NmrApplyNme.Show()
             Case "DRADEREX_DayIntrp"
                 DRADEREX_DayIntrp.Show()
-            Case "DRADEREX_NmrApplyNme"
-                DRADEREX_NmrApplyNme.Show()
             Case "Print_DRADEREX_Nmbrs"
                 Print_DRADEREX_Nmbrs.Show()
         End Select
