@@ -155,7 +155,7 @@ Public Class DRADEREX_NmrChoice
             End Select
         End If
     End Sub
-    Public Sub AddLearYrDayYN()
+    Public Sub AddLeapYrDayYN()
         ' Tests and sets this class's own Shared NmbrYrDaysIn, not DRADEREX_NmrMain.NmbrYrDaysIn.
         If NmbrYrDaysIn > 31 Then
             DRADEREX_NewDateFrm.IsLeapYear()
