@@ -51,7 +51,6 @@ Public Class DRADEREX_NmrFileData
         DRADEREX_NmrEntr.SeparateCount()
 
         DRADEREX_NmrMain.ReadInitial = 1
-        DRADEREX_NmrMain.SaveNmrToFileName = DRADEREX_NmrMain.SaveNmrToFileName
 
         DRADEREX_NmrChoice.Show()
 
